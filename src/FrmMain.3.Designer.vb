@@ -1,0 +1,56 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CboDateTimeBeforeAfter As System.Windows.Forms.ComboBox
+    Friend WithEvents LblAddDateTimeTitle As System.Windows.Forms.Label
+    Friend WithEvents ChkAddDateTime As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkAddUserText_No01 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No01 As System.Windows.Forms.TextBox
+    Friend WithEvents LblFileNameSample_No01 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSampleTitle_No01 As System.Windows.Forms.Label
+    Friend WithEvents GrpFileSetting_No03 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No03 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No03 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No03 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No03 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No02 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No02 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No02 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No02 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No02 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No04 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No04 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No04 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No04 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No04 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No16 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No16 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No16 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No16 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No16 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No12 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No12 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No12 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No12 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No12 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No11 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No11 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No11 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No11 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No11 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No10 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No10 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No10 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No10 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No10 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No09 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No09 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No09 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No09 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No09 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No14 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No14 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No14 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No14 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No14 As System.Windows.Forms.TextBox
+End Class

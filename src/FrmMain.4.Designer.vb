@@ -1,0 +1,52 @@
+Partial Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GrpFileSetting_No08 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No08 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No08 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No08 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No08 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No07 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No07 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No07 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No07 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No07 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No13 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No13 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No13 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No13 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No13 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No06 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No06 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No06 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No06 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No06 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No05 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No05 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No05 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No05 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No05 As System.Windows.Forms.TextBox
+    Friend WithEvents ChkAddNo As System.Windows.Forms.CheckBox
+    Friend WithEvents LblUserFileNameAllTitle As System.Windows.Forms.Label
+    Friend WithEvents TxtUserFileNameAll As System.Windows.Forms.TextBox
+    Friend WithEvents BtnUserFileNameAllSet As System.Windows.Forms.Button
+    Friend WithEvents GrpFileSetting_No15 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No15 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No15 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No15 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No15 As System.Windows.Forms.TextBox
+    Friend WithEvents ChkBulkSave_No04 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No01 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No06 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No05 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No03 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No02 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No15 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No16 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No12 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No11 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No10 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No09 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No14 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No08 As System.Windows.Forms.CheckBox
+End Class

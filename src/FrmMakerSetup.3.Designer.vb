@@ -1,0 +1,55 @@
+Partial Class FrmMakerSetup
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TxtAwAdjust_QuickMode_Adj6 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtAwAdjust_QuickMode_Adj5 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtAwAdjust_QuickMode_Adj4 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtAwAdjust_QuickMode_Adj3 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtAwAdjust_QuickMode_Adj2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtAwAdjust_QuickMode_Adj1 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtAwAdjust_QuickMode_Aw6 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtAwAdjust_QuickMode_Aw5 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtAwAdjust_QuickMode_Aw4 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtAwAdjust_QuickMode_Aw3 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtAwAdjust_QuickMode_Aw2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtAwAdjust_QuickMode_Aw1 As System.Windows.Forms.TextBox
+    Friend WithEvents LblAwAdjust_QuickMode_Point6 As System.Windows.Forms.Label
+    Friend WithEvents LblAwAdjust_QuickMode_Point5 As System.Windows.Forms.Label
+    Friend WithEvents LblAwAdjust_QuickMode_Point4 As System.Windows.Forms.Label
+    Friend WithEvents LblAwAdjust_QuickMode_Point3 As System.Windows.Forms.Label
+    Friend WithEvents LblAwAdjust_QuickMode_Point2 As System.Windows.Forms.Label
+    Friend WithEvents LblAwAdjust_QuickMode_Point1 As System.Windows.Forms.Label
+    Friend WithEvents LblCellTempMonitorTitle As System.Windows.Forms.Label
+    Friend WithEvents BtnBack As System.Windows.Forms.Button
+    Friend WithEvents GrpCellManage As System.Windows.Forms.GroupBox
+    Friend WithEvents GrpCellCoefsStability As System.Windows.Forms.GroupBox
+    Friend WithEvents LblStabilityCoefs_b5 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityCoefs_b4 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityCoefs_b3 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityCoefs_b2 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityCoefs_b1 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityCoefs_a5 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityCoefs_a4 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityCoefs_a3 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityCoefs_a2 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityCoefs_a1 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityAw5 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityAw4 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityAw3 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityAw2 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityAw1 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityNoTitle As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityCoefs_aTitle As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityAwTitle As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityNo1 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityNo2 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityCoefs_bTitle As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityNo3 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityNo4 As System.Windows.Forms.Label
+    Friend WithEvents LblStabilityNo5 As System.Windows.Forms.Label
+    Friend WithEvents GrpCellCoefsQuick As System.Windows.Forms.GroupBox
+    Friend WithEvents LblQuickCoefs_b5 As System.Windows.Forms.Label
+    Friend WithEvents LblQuickCoefs_b4 As System.Windows.Forms.Label
+    Friend WithEvents LblQuickCoefs_b3 As System.Windows.Forms.Label
+    Friend WithEvents LblQuickCoefs_b2 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,4 @@
+Partial Class FrmMeasureCondition
+    Inherits System.Windows.Forms.Form
+
+End Class
