@@ -1953,6 +1953,17 @@ Label1:
         '
     End Function
     '
+    ''' <summary>
+    ''' STX から ETX までの全文字の XOR を、大文字の16進2桁で返す。
+    ''' </summary>
+    Public Function CalcBcc(ByVal dt As String) As String
+        Dim bcc As Integer = 0
+        For Each c As Char In dt
+            bcc = bcc Xor AscW(c)
+        Next
+        Return bcc.ToString("X2")
+    End Function
+    '
     Public Sub ReceiveString(ByRef ReceiveDt As String)
         '
         ReceiveDt = ReceiveData

@@ -39,6 +39,88 @@ Public Class FrmCalAw_Multi
   End Sub
 
   '---------------------------------------------------------------------------
+  '   Form Shown
+  '---------------------------------------------------------------------------
+  Private Sub FrmCalAw_Multi_Shown(sender As Object, e As System.EventArgs)
+    Dim idx As Integer
+    Dim pt As Integer
+
+    '* Aw校正モードへ (RMM は CalMeasureMode で読む)
+    If SetData.CalMode = enum_CalMode.Quick Then
+      OptCalMode_Quick.Checked = True
+    Else
+      OptCalMode_Stability.Checked = True
+    End If
+    CalMeasureMode = SetData.CalMode
+    CalMode = 1
+    CalMode_SendRequest = True
+
+    '* 共通設定
+    CboLineType.SelectedIndex = SetData.LineType(0)
+    For idx = 1 To 3
+      StdAw00(idx) = SetData.StdAw(0, idx)
+      TxtStdAw(idx).Text = StdAw00(idx).ToString("0.000")
+    Next
+    UdSampleTime.Value = SetData.SampleTime(0)
+    If SetData.StabilityModeCondition = enum_StabilityModeCondition.SampleTime Then
+      OptSampleTime.Checked = True
+    Else
+      OptStabilityTime.Checked = True
+    End If
+    UdJudgeTime.Value = SetData.StabilityModeJudgeTime
+    UdJudgeRange.Value = CDec(SetData.StabilityModeJudgeRange)
+    If SetData.CalibrationSoundPlay = cls.OFF Then
+      OptSoundPlay_OFF.Checked = True
+    Else
+      OptSoundPlay_ON.Checked = True
+    End If
+
+    '* 各CH
+    For idx = 1 To 16
+      OptNo(idx).Visible = (idx <= DeviceInfo.UseCH)
+      With MltMeasure(idx)
+        For pt = 1 To 3
+          .StdAw(pt) = SetData.StdAw(idx, pt)
+        Next
+        .LineType = SetData.LineType(idx)
+        .MeasureTime = SetData.SampleTime(idx)
+        .JudgeTime = SetData.JudgeTime(idx)
+        .JudgeRange = SetData.JudgeRange(idx)
+        .SerialNo = SetData.SerialNo(idx)
+        .CalMode = SetData.CalMode
+        .StabilityModeCondition = SetData.StabilityModeCondition
+      End With
+    Next
+
+    OptNo(1).Checked = True
+    SelectCH = 1
+    Call Disp_MltMeasure(1)
+
+    ' Set last, so loading the line types above sends no coefficient reset.
+    mFormLoadFlag = True
+  End Sub
+
+  '---------------------------------------------------------------------------
+  '   All Set Button: 共通設定を全CHへ
+  '---------------------------------------------------------------------------
+  Private Sub BtnAllSet_Click(sender As Object, e As System.EventArgs)
+    Dim idx As Integer
+    Dim pt As Integer
+
+    For idx = 1 To 16
+      With MltMeasure(idx)
+        .LineType = CboLineType.SelectedIndex
+        For pt = 1 To 3
+          .StdAw(pt) = StdAw00(pt)
+        Next
+        .MeasureTime = UdSampleTime.Value
+        .JudgeTime = CInt(UdJudgeTime.Value)
+        .JudgeRange = CSng(UdJudgeRange.Value)
+      End With
+    Next
+  End Sub
+
+  '---------------------------------------------------------------------------
   '   Form Close Initialize
   '---------------------------------------------------------------------------
   Private Sub FrmCal_Aw_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
@@ -707,9 +789,8 @@ Public Class FrmCalAw_Multi
 
       .Comment = MltMeasure(ch).Comment
 
-      ' This branches on the global CalMode, not on CalMeasureMode, which the mode buttons on this
-      ' form set.
-      If CalMode = enum_CalMode.Quick Then
+      ' CalMeasureMode is the mode the buttons on this form set and WHC1/WHC3 send.
+      If CalMeasureMode = enum_CalMode.Quick Then
         .Quick_LineType = MltMeasure(ch).LineType
         '   AwCoefs Save 
         For usech = 1 To 2

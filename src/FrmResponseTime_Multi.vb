@@ -365,7 +365,7 @@ Public Class FrmResponseTime_Multi
                             ' Logs are numbered from 1. A Log_Count of 0 writes only the header
                             ' lines.
                             For i As Integer = 1 To .Log_Count
-                                objOnly = String.Format("{0},{1},{2},{3},{4},{5}", i.ToString, .Log_Time(i).ToString, .Log_CellTemp(i).ToString("0.0"), .Log_CellAw(i).ToString("0.000"), .Log_Temp(i).ToString("0.0"), .Log_Humi(i).ToString("0.0"))
+                                objOnly = String.Format("{0},{1},{2},{3},{4},{5}", i.ToString, .Log_ElapsedTime(i).ToString, .Log_CellTemp(i).ToString("0.0"), .Log_CellAw(i).ToString("0.000"), .Log_Temp(i).ToString("0.0"), .Log_Humi(i).ToString("0.0"))
                                 sw.WriteLine(objOnly)
                             Next
                         End With

@@ -181,6 +181,66 @@ Module ModConst
         CELL_STATUS_ERROR             'エラー11
     End Enum
 
+    Public Enum EnumCELLSTATUS
+        CELLSTATUS_OPERATING_INIT = 0   '未接続
+    End Enum
+
+    '較正モード(CAL:コマンド)
+    Public Enum EnumCALMODE
+        CAL_MODE_NONE = 0               '通常測定
+        CAL_MODE_CELLMAMAGE = 3         'セルデータ管理
+    End Enum
+
+    Public Enum enum_CalMode
+        Quick = 0
+        Stability = 1
+    End Enum
+
+    Public Enum enum_StabilityModeCondition
+        SampleTime = 0
+        StabilityTime = 1
+    End Enum
+
+    'MultiPointMeasure.EnumMeasureStatus と同じ値
+    Public Enum enum_MeasureStatus
+        No0 = 0     '待機
+        No1         '開始
+        No2         'メッセージ待ち
+        No3         '測定中
+        No4         '終了
+    End Enum
+
+    Public Enum enum_CellDataGet_ProcNo_t
+        InitializeState = 0
+        ProcNo0 = 0
+        GetCellDataRequest = 1
+        CellDataWaitResponse = 2
+        GetCellDataComplete = 3
+    End Enum
+
+    Public Enum cls
+        OFF = 0
+        [ON] = 1
+    End Enum
+
+    'USER_LINE_TYPE の添字
+    Public Enum EnumUSER_LINE_TYPE
+        USER_LINETYPE_LIN_LIN = 0
+        USER_LINETYPE_EXP_LIN_LIN = 1
+        USER_LINETYPE_EXP_EXP_LIN = 2
+    End Enum
+
+    Public Enum USER_DATA_FILE_RESULT
+        USER_DATA_FILE_OK = 0
+        USER_DATA_FILE_NG = -1
+    End Enum
+
+    '応答時間校正 セル種類
+    Public Enum EnumCellType
+        SHT3x = 0
+        ADCell = 1
+    End Enum
+
     'データー入力画面の各項目の最小と最大値
     Public Const EDIT_VALUE_AW_MIN As Integer = 0
     ''' <summary>
@@ -215,11 +275,11 @@ Module ModConst
     ' パケット制御コード
     Public Const SOH = &H1S
     ''' <summary>
-    ''' The S suffix makes these control codes Short, not Integer.
+    ''' Characters, not numbers, so frames are built and searched with the control codes themselves.
     ''' </summary>
-    Public Const STX = &H2S
-    Public Const ETX = &H3S
-    Public Const EOT = &H4S
+    Public Const STX As Char = ChrW(&H2)
+    Public Const ETX As Char = ChrW(&H3)
+    Public Const EOT As Char = ChrW(&H4)
     Public Const ACK = &H6S
     Public Const NAK = &H15S
 

@@ -66,6 +66,10 @@ Module modRegistry
         Call Reg_Load_QuickModeTimeSet()
 
         Call Reg_Load_StabilityModeCondition()
+
+        Call Reg_Load_CalibrationSoundPlay()
+
+        Call Reg_Load_UseCh()
     End Sub
 
     ''' <summary>
