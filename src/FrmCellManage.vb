@@ -273,14 +273,14 @@ Public Class FrmCellManage
         Next
     End Sub
 
-    Private Sub TxtComment_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TxtComment_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtComment.GotFocus
         With TxtComment
             .ImeMode = Windows.Forms.ImeMode.Off
             .ImeMode = Windows.Forms.ImeMode.Disable
         End With
     End Sub
 
-    Private Sub TxtComment_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub TxtComment_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TxtComment.Validating
         Dim iLp As Integer
         Dim sTmp As String
         Dim sInput As String = TxtComment.Text

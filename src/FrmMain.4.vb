@@ -638,7 +638,7 @@ Partial Public Class FrmMain
         End With
 
         '文字列に対するファイル名の検査
-        If IsValidFileName(szText) Then
+        If Not IsValidFileName(szText) Then
             szText = CorrectFileName(szText)
         End If
 

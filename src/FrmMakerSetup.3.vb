@@ -50,24 +50,24 @@ Partial Public Class FrmMakerSetup
         Idx = CboChSelect_CellSave.SelectedIndex
         If Idx = 0 Then
             For ch = 1 To DeviceInfo.UseCH
-                If CellStatus(ch).Connect Then
+                If CellStatus(Comm_CH_To_CN_Convert(ch)).Connect Then
                     ' These values are the coefficients last loaded or computed on this form, so
                     ' one cell's lines can be copied to others.
                     Comm.AwAdjust_Quick_LineType = CellQuickLineType
                     Comm.AwAdjust_Quick_Coefs = QuickModeCoefs
-                    Call MakerSetup_Set_QuickMode_AwAdjust(ch)
+                    Call MakerSetup_Set_QuickMode_AwAdjust(Comm_CH_To_CN_Convert(ch))
                     Comm.AwAdjust_Stability_LineType = CellStabilityLineType
                     Comm.AwAdjust_Stability_Coefs = StabilityModeCoefs
-                    Call MakerSetup_Set_StabilityMode_AwAdjust(ch)
+                    Call MakerSetup_Set_StabilityMode_AwAdjust(Comm_CH_To_CN_Convert(ch))
                 End If
             Next ch
         Else
             Comm.AwAdjust_Quick_LineType = CellQuickLineType
             Comm.AwAdjust_Quick_Coefs = QuickModeCoefs
-            Call MakerSetup_Set_QuickMode_AwAdjust(Idx)
+            Call MakerSetup_Set_QuickMode_AwAdjust(Comm_CH_To_CN_Convert(Idx))
             Comm.AwAdjust_Stability_LineType = CellStabilityLineType
             Comm.AwAdjust_Stability_Coefs = StabilityModeCoefs
-            Call MakerSetup_Set_StabilityMode_AwAdjust(Idx)
+            Call MakerSetup_Set_StabilityMode_AwAdjust(Comm_CH_To_CN_Convert(Idx))
         End If
 
         Call Button_Enable()
@@ -651,7 +651,7 @@ Partial Public Class FrmMakerSetup
         AwAdjust_Stability_SendRequest = True
         Do
         Loop Until AwAdjust_Stability_SendRequest = False
-        MakerSetup_Set_StabilityMode_AwAdjust = AwAdjust_Quick_CommResult
+        MakerSetup_Set_StabilityMode_AwAdjust = AwAdjust_Stability_CommResult
 
     End Function
 

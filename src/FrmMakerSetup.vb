@@ -65,17 +65,16 @@ Partial Class FrmMakerSetup
     Private myUsbDeviceCount As Integer
 
     ''' <summary>
-    ''' These arrays have no size until assigned and stay Nothing until then, so indexing them first
-    ''' throws NullReferenceException.
+    ''' Six points 0..5 for the tables, five segments 0..4 for the coefficients.
     ''' </summary>
-    Private QuickMode As AwAdjust_t()
+    Private QuickMode(5) As AwAdjust_t
     ''' <summary>
     ''' The coefficient arrays are typed from modUserType, while the point arrays use AwAdjust_t
     ''' unqualified; both names must resolve in this namespace.
     ''' </summary>
-    Private QuickModeCoefs() As modUserType.AwAdjustCoefs_t
-    Private StabilityMode As AwAdjust_t()
-    Private StabilityModeCoefs() As modUserType.AwAdjustCoefs_t
+    Private QuickModeCoefs(4) As modUserType.AwAdjustCoefs_t
+    Private StabilityMode(5) As AwAdjust_t
+    Private StabilityModeCoefs(4) As modUserType.AwAdjustCoefs_t
     ''' <summary>
     ''' These line type values start at 0 until cell data sets them.
     ''' </summary>

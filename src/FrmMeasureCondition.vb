@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class FrmMeasureCondition
     Inherits System.Windows.Forms.Form
 
-    Private Sub FrmMeasureCondition_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmMeasureCondition_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Forms with more than 8 channels get the taller layout so the second bank of groups fits.
         If DeviceInfo.UseCH <= 8 Then
@@ -14,7 +14,7 @@ Partial Public Class FrmMeasureCondition
 
     End Sub
 
-    Private Sub FrmMeasureCondition_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmMeasureCondition_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 
         Dim I As Integer
 
