@@ -232,7 +232,7 @@ Module ModConst
 
     Public Enum USER_DATA_FILE_RESULT
         USER_DATA_FILE_OK = 0
-        USER_DATA_FILE_NG = -1
+        USER_DATA_FILE_NG = 1
     End Enum
 
     '応答時間校正 セル種類
