@@ -157,6 +157,9 @@ Public Class FrmCalAw_Multi
     If OptCalMode_Quick.Checked = True Then
       CalMeasureMode = 0
       GrpStabilityModeCondition.Enabled = False
+      For idx As Integer = 1 To 16
+        MltMeasure(idx).CalMode = CalMeasureMode
+      Next
     End If
 
   End Sub
@@ -165,6 +168,9 @@ Public Class FrmCalAw_Multi
     If OptCalMode_Stability.Checked = True Then
       CalMeasureMode = 1
       GrpStabilityModeCondition.Enabled = True
+      For idx As Integer = 1 To 16
+        MltMeasure(idx).CalMode = CalMeasureMode
+      Next
     End If
 
   End Sub
@@ -270,6 +276,7 @@ Public Class FrmCalAw_Multi
       End With
     Next
 
+    Call Reg_Save_CalMode()
     Call Reg_Save_LineType()
     Call Reg_Save_StdAw()
     Call Reg_Save_SerialNo()
