@@ -252,8 +252,9 @@ Partial Public Class FrmMain
                                     End If
 
                                     ' The first quick-mode row is written at exactly second 300,
-                                    ' whatever the interval.
-                                    If .ElapsedTime = 300 Then
+                                    ' whatever the interval, unless 300 is the limit, whose row
+                                    ' comes from the block below.
+                                    If .ElapsedTime = 300 And .ElapsedTime < time_limit Then
                                         '一括保存しない
                                         If ChkBulkSave(ch).Checked = False Then
                                             FileWriter_Save(ch, Dtm, .CellAw, .CellTemp, Temp, Humi)

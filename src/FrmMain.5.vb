@@ -121,6 +121,11 @@ Partial Public Class FrmMain
             Led_OFF(CH)     'LED消灯
             'ファイル関係クローズ
             FileWriter_Close(CH)
+            ' Left as if the cell were taken out, so a cell still plugged in is taken as newly
+            ' connected and gets a new log file instead of rows written to the closed one.
+            CellStatus(No).PrevConnect = False
+            CellStatus(No).BuzzerFlag = False
+            ChkBulkSave(CH).Enabled = True
 
         Next
         'グラフ
