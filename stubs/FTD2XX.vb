@@ -159,8 +159,14 @@ Module FTD2XX
     Private Sub LoadDevice()
         Dim seen(16) As Boolean
         Dim path As String = DeviceFile()
+        Dim lines As String() = {}
         If path IsNot Nothing Then
-            For Each line As String In File.ReadAllLines(path)
+            Try
+                lines = File.ReadAllLines(path)
+            Catch ex As IOException
+                Return      ' being written: keep the last reading
+            End Try
+            For Each line As String In lines
                 Dim f As String() = line.Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
                 If f.Length = 0 Then Continue For
                 Select Case f(0).ToLowerInvariant()

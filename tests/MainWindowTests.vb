@@ -62,12 +62,12 @@ Public Class MainWindowTests
         SetData.MeasureMode(2) = 0
         Reg_Save_Setup()
         ShowMain()
-        Plug("3 0.753 25.1 start" & vbLf & "1 0.412 24.0 start" & vbLf)
+        SetCells("3 0.753 25.1 start" & vbLf & "1 0.412 24.0 start" & vbLf)
         TickUntilConnected(1, 2)
         Assert.Equal(Color.Lime, mForm.LblLed_No01.BackColor)
         Tick(2 * 20)
         ' A change of 0.007 is beyond the judge range: stable again one judge time (60 s) later.
-        Plug("3 0.760 25.1 start" & vbLf & "1 0.412 24.0 start" & vbLf)
+        SetCells("3 0.760 25.1 start" & vbLf & "1 0.412 24.0 start" & vbLf)
         WaitFor(Function() CellStatus(3).CellAw > 0.755)
         Tick(2 * 59)
         Assert.False(CellStatus(3).BuzzerFlag)
@@ -106,7 +106,7 @@ Public Class MainWindowTests
         Reg_Save_Setup()
         ShowMain()
         Assert.Equal(My.Resources.START_MODE_ALL, mForm.LblStartMode.Text)
-        Plug("3 0.5 25" & vbLf)
+        SetCells("3 0.5 25" & vbLf)
         TickUntilConnected(1)
         mForm.BtnAllStart.PerformClick()
         WaitFor(Function() CellStatus(3).Status = 6)
@@ -135,7 +135,7 @@ Public Class MainWindowTests
         SetData.LogInterval(1) = 5
         Reg_Save_Setup()
         ShowMain()
-        Plug("3 0.5 25 start" & vbLf)
+        SetCells("3 0.5 25 start" & vbLf)
         TickUntilConnected(1)
         ' What each dialog button of the window does before its dialog opens (the files are closed,
         ' CAS sent); while the dialog is open the timer stands and the instrument detects the cell again.
@@ -158,7 +158,7 @@ Public Class MainWindowTests
         SetData.JudgeTime(1) = 1
         Reg_Save_Setup()
         ShowMain()
-        Plug("3 0.5 25 start" & vbLf)
+        SetCells("3 0.5 25 start" & vbLf)
         TickUntilConnected(1)
         TickUntil(Function() CellStatus(3).Status = 8, 70)
         Assert.True(SoundPlayFlag)
@@ -174,7 +174,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub LiveValuesAndGraph_ShowTheChosenChannelOnTheAwAxisSavedInTheRegistry()
         ShowMain()
-        Plug("3 0.753 25.1 start" & vbLf)
+        SetCells("3 0.753 25.1 start" & vbLf)
         TickUntilConnected(1)
         Dim points As Integer = mForm.Chart1.Series(0).Points.Count
         Tick(2 * 5)
@@ -214,7 +214,7 @@ Public Class MainWindowTests
         mForm.TxtBulkSaveFileName.Text = "Batch7"
         CallPrivate(mForm, "TxtBulkSaveFileName_Validating", mForm.TxtBulkSaveFileName, New ComponentModel.CancelEventArgs())
 
-        Plug("3 0.5 25 start" & vbLf & "1 0.6 24 start" & vbLf)
+        SetCells("3 0.5 25 start" & vbLf & "1 0.6 24 start" & vbLf)
         TickUntilConnected(1, 2)
         Assert.Matches("^FileName,run_A_\d{14}_No1\.csv$", ReadCsv("run_A_*_No1.csv")(1))
         TickUntil(Function() CellStatus(1).Status = 8, 70)
@@ -295,19 +295,6 @@ Public Class MainWindowTests
                 End Function)
     End Sub
 
-    ''' <summary>Replaces the device file while the comm task runs: the stand-in reads it at every poll, and
-    ''' must see neither a half-written file (its cells would drop out) nor an open one.</summary>
-    Private Sub Plug(ByVal cells As String)
-        File.WriteAllText(DeviceFile & ".new", "channels 16" & vbLf & "ambient 24.8 45.5" & vbLf & cells)
-        WaitFor(Function()
-                    Try
-                        File.Replace(DeviceFile & ".new", DeviceFile, Nothing)
-                        Return True
-                    Catch ex As IOException
-                        Return False
-                    End Try
-                End Function)
-    End Sub
 
     Private Sub TickUntil(ByVal done As Func(Of Boolean), ByVal seconds As Integer)
         For i As Integer = 1 To seconds * 2

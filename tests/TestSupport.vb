@@ -29,7 +29,22 @@ Public MustInherit Class ProgramTestBase
 
     ''' <summary>Writes the device file: 16 channels, the ambient line, then the given cell lines.</summary>
     Protected Sub SetCells(ByVal cells As String)
-        File.WriteAllText(DeviceFile, "channels 16" & vbLf & "ambient 24.8 45.5" & vbLf & cells)
+        ' Written aside and swapped in whole, so the stand-in never reads half a file; retried while
+        ' the stand-in on the comm thread has the file open.
+        Dim temp As String = DeviceFile & ".new"
+        File.WriteAllText(temp, "channels 16" & vbLf & "ambient 24.8 45.5" & vbLf & cells)
+        If Not File.Exists(DeviceFile) Then
+            File.Move(temp, DeviceFile)
+            Return
+        End If
+        WaitFor(Function()
+                    Try
+                        File.Replace(temp, DeviceFile, Nothing)
+                        Return True
+                    Catch ex As IOException
+                        Return False
+                    End Try
+                End Function)
     End Sub
 
     ''' <summary>Opens the device and reads RID, as FrmMain_Shown does.</summary>
