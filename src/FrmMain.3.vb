@@ -539,6 +539,11 @@ Partial Public Class FrmMain
         TmrTick.Stop()
         FrmCalAw_Multi.ShowDialog()
         FrmCalAw_Multi.Dispose()
+        ' The dialog tracked the connections itself; a cell still plugged in is taken as newly
+        ' connected, so it gets a new log file.
+        For ch As Integer = 1 To 16
+            CellStatus(ch).PrevConnect = False
+        Next
         ' The calibration dialog can change the settings, so the conditions display is refreshed.
         Call Disp_MeasureCondition()
         TmrTick.Start()
@@ -559,6 +564,9 @@ Partial Public Class FrmMain
         TmrTick.Stop()
         FrmResponseTime_Multi.ShowDialog()
         FrmResponseTime_Multi.Dispose()
+        For ch As Integer = 1 To 16
+            CellStatus(ch).PrevConnect = False
+        Next
         TmrTick.Start()
     End Sub
 #End Region
