@@ -40,21 +40,6 @@ Public Class CellManageTests
         End Using
     End Function
 
-    ''' <summary>Answers the next file dialog with the given path, as a user typing it and pressing Save/Open.</summary>
-    Private Shared Function AnswerFileDialog(ByVal dlg As FileDialog, ByVal path As String) As Timer
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick,
-            Sub()
-                Dim part As Func(Of String, Object) = Function(name) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dlg)
-                If Not DirectCast(part("form"), Form).Visible Then Return
-                t.Stop()
-                DirectCast(part("fileNameComboBox"), ComboBox).Text = path
-                DirectCast(part("openSaveButton"), Button).PerformClick()
-            End Sub
-        t.Start()
-        Return t
-    End Function
-
     <Fact>
     Public Sub CellLoad_ShowsWhatTheCellHolds()
         SeedChannel1()

@@ -77,12 +77,16 @@ Public Class MakerSetupTests
             SetTable(f, "Stability", 1, 0.2F, -0.01F, 0.6F, 0.02F, 0.95F, 0.0F)
             LoadCell(f, 1)
             saved = Table(f, "Quick") & Table(f, "Stability")
-            AnswerFileDialog(f.DlgFileSave, file, Sub() CallPrivate(f, "BtnFileSave_Click", Nothing, EventArgs.Empty))
+            Using AnswerFileDialog(f.DlgFileSave, file)
+                CallPrivate(f, "BtnFileSave_Click", Nothing, EventArgs.Empty)
+            End Using
             Assert.Contains(My.Resources.DLGMSG_FINISH_CELLDATA_FILESAVE, answers.Texts.Last())
         End Using
         ' A fresh form, with no cell read, loads the file.
         Using f As FrmMakerSetup = OpenMaker()
-            AnswerFileDialog(f.DlgFileLoad, file, Sub() CallPrivate(f, "BtnFileLoad_Click", Nothing, EventArgs.Empty))
+            Using AnswerFileDialog(f.DlgFileLoad, file)
+                CallPrivate(f, "BtnFileLoad_Click", Nothing, EventArgs.Empty)
+            End Using
             Assert.Equal(saved, Table(f, "Quick") & Table(f, "Stability"))
             Assert.True(f.BtnCellSave.Enabled)
         End Using
@@ -186,21 +190,4 @@ Public Class MakerSetupTests
     Private Shared Function Find(ByVal f As Form, ByVal name As String) As Control
         Return f.Controls.Find(name, True).Single()
     End Function
-
-    ''' <summary>Runs the action; when its file dialog opens, types the path and presses Open/Save.</summary>
-    Private Shared Sub AnswerFileDialog(ByVal dlg As FileDialog, ByVal file As String, ByVal action As Action)
-        Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
-        Using t As New Timer With {.Interval = 50}
-            AddHandler t.Tick, Sub()
-                                   Dim form As Form = DirectCast(GetType(FileDialog).GetField("form", flags).GetValue(dlg), Form)
-                                   If form IsNot Nothing AndAlso form.Visible Then
-                                       t.Stop()
-                                       DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dlg), ComboBox).Text = file
-                                       DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dlg), Button).PerformClick()
-                                   End If
-                               End Sub
-            t.Start()
-            action()
-        End Using
-    End Sub
 End Class

@@ -73,6 +73,23 @@ Public MustInherit Class ProgramTestBase
         Loop
     End Sub
 
+    ''' <summary>Answers the next file dialog with the given path, as a user typing it and pressing
+    ''' Save/Open (Mono's FileDialog parts); dispose the timer after the call that opens the dialog.</summary>
+    Protected Shared Function AnswerFileDialog(ByVal dlg As FileDialog, ByVal path As String) As Timer
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick,
+            Sub()
+                Dim part As Func(Of String, Object) = Function(name) GetType(FileDialog).GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(dlg)
+                Dim form As Form = DirectCast(part("form"), Form)
+                If form Is Nothing OrElse Not form.Visible Then Return
+                t.Stop()
+                DirectCast(part("fileNameComboBox"), ComboBox).Text = path
+                DirectCast(part("openSaveButton"), Button).PerformClick()
+            End Sub
+        t.Start()
+        Return t
+    End Function
+
     Protected Shared Function CallPrivate(ByVal target As Object, ByVal name As String, ParamArray args As Object()) As Object
         Return target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, args)
     End Function
