@@ -284,13 +284,14 @@ Public Class FrmCellManage
         Dim iLp As Integer
         Dim sTmp As String
         Dim sInput As String = TxtComment.Text
-        Dim boErrorFlag As Boolean = True
+        Dim boErrorFlag As Boolean = False
 
         If sInput.Length > 0 Then
             For iLp = 0 To sInput.Length - 1
                 sTmp = sInput.Substring(iLp, 1)
                 If (sTmp >= "A" And sTmp <= "Z") Or (sTmp >= "a" And sTmp <= "z") Or (sTmp >= "0" And sTmp <= "9") Or sTmp = "_" Or sTmp = " " Then   '英数字OKの場合
-                    boErrorFlag = False
+                Else
+                    boErrorFlag = True
                     Exit For
                 End If
             Next iLp

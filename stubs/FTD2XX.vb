@@ -6,8 +6,9 @@
 '   ambient 24.8 45.5    room temperature in degC, humidity in %RH
 '   1 0.753 25.1         cell number, Aw, cell temperature in degC
 '   3 0.852 24.0 start   "start": the cell's own start key (per-channel start mode)
-' With AW_DEVICE unset or naming no file no device is attached. What the PC writes is kept
-' while the program runs.
+' With AW_DEVICE unset or naming no file no device is attached; a file deleted after the device
+' was opened is an unplugged device, whose writes and reads fail with FT_IO_ERROR. What the PC
+' writes is kept while the program runs.
 Imports System.Globalization
 Imports System.IO
 Imports System.Threading
@@ -124,6 +125,7 @@ Module FTD2XX
     Public Function FT_Write_String(ByVal lngHandle As Integer, ByVal lpszBuffer As String, ByVal lngBufferSize As Integer, ByRef lngBytesWritten As Integer) As Integer
         Dim st As Integer = lpszBuffer.IndexOf(ChrW(2))
         Dim ed As Integer = lpszBuffer.IndexOf(ChrW(3))
+        If DeviceFile() Is Nothing Then Return FT_RESULT_t.FT_IO_ERROR
         SyncLock mLock
             If st < 0 OrElse ed < st Then
                 mReply = ""
@@ -137,6 +139,7 @@ Module FTD2XX
 
     Public Function FT_Read_String(ByVal lngHandle As Integer, ByRef lpszBuffer As String, ByVal lngBufferSize As Integer, ByRef lngBytesReturned As Integer) As Integer
         Thread.Sleep(5)
+        If DeviceFile() Is Nothing Then Return FT_RESULT_t.FT_IO_ERROR
         SyncLock mLock
             lpszBuffer = mReply
             lngBytesReturned = mReply.Length

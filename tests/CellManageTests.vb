@@ -181,15 +181,16 @@ Public Class CellManageTests
     End Sub
 
     <Fact>
-    Public Sub CommentCheck_RefusesTextWithoutALetterOrDigit()
+    Public Sub CommentCheck_RefusesAnyCharacterNotAllowed()
         Using f As New FrmCellManage
-            For Each text As String In {"#!?", "ROOM A"}
+            For Each text As String In {"Lab,7#", "Batch 42"}
                 f.TxtComment.Text = text
                 Dim e As New CancelEventArgs
                 Using answers As New MessageAnswerer(DialogResult.OK)
                     CallPrivate(f.TxtComment, "OnValidating", e)
-                    Assert.Equal(text = "#!?", e.Cancel)
-                    Assert.Equal(If(e.Cancel, 1, 0), answers.Texts.Count)
+                    ' A refused comment cancels the validation, which keeps the focus in the box.
+                    Assert.Equal(text = "Lab,7#", e.Cancel)
+                    Assert.Equal(If(e.Cancel, {My.Resources.DLGMSG_TITLE_ERROR_DATA & ": " & My.Resources.DLGMSG_ERROR_DATA}, {}), answers.Texts)
                 End Using
             Next
         End Using

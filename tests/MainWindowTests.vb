@@ -251,10 +251,9 @@ Public Class MainWindowTests
     <Fact>
     Public Sub CommError_ClosesTheWindowWithItsMessageAndNoQuestion()
         ShowMain()
-        ' What the comm task does on an I/O error of the status poll.
-        CommLoop = False
+        ' The instrument unplugged: the status poll's send fails with an I/O error and the comm task ends.
+        File.Delete(DeviceFile)
         WaitFor(Function() MyCommTask.IsCompleted)
-        CommErrorFlag = True
         Using answers As New MessageAnswerer(DialogResult.OK)
             Tick(1)
             Assert.Equal({My.Resources.DLGMSG_TITLE_ERROR_COMM & ": " & My.Resources.DLGMSG_ERROR_COMM_IO}, answers.Texts)
