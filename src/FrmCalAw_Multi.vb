@@ -873,7 +873,7 @@ Public Class FrmCalAw_Multi
     ch = CInt(DirectCast(sender, MultiPointMeasure).Tag)
 
     With MltMeasure(ch)
-      ' The operator name is quoted only in FileData. Only Result is written to the file below.
+      ' The operator name is quoted only in FileData, the text written to the file below.
       .Result_Insert(My.Resources.FILE_TITLE_OPERATOR_NAME + "," + CboOperatorName.Text)
       .Result_Insert(My.Resources.TITLE_CALIB_DATE + "," + DateTimePicker.Text)
       .FileData_Insert(My.Resources.FILE_TITLE_OPERATOR_NAME + ",""" + CboOperatorName.Text + """")
@@ -904,7 +904,7 @@ Public Class FrmCalAw_Multi
             ' The append flag is True, so choosing an existing file adds to it rather than
             ' replacing it. Text is written as Shift-JIS.
             sw = My.Computer.FileSystem.OpenTextFileWriter(DlgFileSave.FileName, True, GetEncoding("Shift-JIS"))
-            sw.Write(MltMeasure(ch).Result)
+            sw.Write(MltMeasure(ch).FileSaveData)
             sw.Close()
             Call DispMessage_Finish_CalData_FileSave()
           Catch ex As Exception

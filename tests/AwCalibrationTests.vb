@@ -8,7 +8,7 @@ Public Class AwCalibrationTests
     Inherits ProgramTestBase
 
     <Fact>
-    Public Sub TwoPointRun_ReachesTheCoefficientsFromMeasuredAndStandardAw()
+    Public Sub TwoPointRun_ReachesTheCoefficientsAndSavesThePointsToFile()
         SetData.CalibrationSoundPlay = cls.OFF                 ' no buzzer: no sound file here
         SetCells("3 0.760 25.0" & vbLf)
         OpenDevice()
@@ -17,6 +17,10 @@ Public Class AwCalibrationTests
             form.OptCalMode_Quick.Checked = True                ' quick: each point ends by its time
             Dim panel As MultiPointMeasure = form.MltMeasure_No01
             WaitFor(Function() panel.CellConnect)
+            ' Get cell data, once the form has read the connected cell; then a comment typed in.
+            WaitFor(Function() CellStatus(Comm_CH_To_CN_Convert(1)).CellData.SerialNo = 3)
+            CallPrivate(form, "BtnGetCellData_Click", Nothing, EventArgs.Empty)
+            panel.Comment = "ROOM A"
             CallPrivate(panel, "BtnStartStop_Click", Nothing, EventArgs.Empty)
             MeasurePoint(panel, 1, "0.760")
             SetCells("3 0.860 25.0" & vbLf)
@@ -30,6 +34,17 @@ Public Class AwCalibrationTests
             Assert.Equal(0.069F, panel.AwCoefs_b(1), 4)
             Assert.Equal(1.0F, panel.AwCoefs_Aw(1), 3)
             Assert.True(panel.BtnSet.Enabled)
+
+            ' Save file writes the panel's file text: each point's standard and measured Aw.
+            Dim csv As String = Path.Combine(WorkDir, "awcal.csv")
+            File.Delete(csv)
+            Using dialog As Timer = AnswerFileDialog(form.DlgFileSave, csv), answers As New MessageAnswerer(DialogResult.OK)
+                CallPrivate(panel, "BtnFileSave_Click", Nothing, EventArgs.Empty)
+            End Using
+            Dim lines As String() = File.ReadAllLines(csv, Text.Encoding.GetEncoding("Shift-JIS"))
+            For Each line As String In {"SerialNo.,000003", "Comments,""ROOM A""", "No,StandardAw,MeasuredAw", "1,0.753,0.760", "2,0.843,0.860", "a1,0.90000", "b1,0.06900", "Aw1,1.000"}
+                Assert.Contains(line, lines)
+            Next
         End Using
     End Sub
 
