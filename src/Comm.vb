@@ -100,6 +100,7 @@ Module Comm
         ' Runs until CommLoop is cleared. Each pass first handles every pending request and then
         ' performs one step of the polling cycle.
         Dim i As Integer
+        Dim cn As Integer
         '
         While (CommLoop = True)
             '
@@ -151,10 +152,12 @@ Module Comm
                 '
                 If (CellDataGet_SendRequest(i) = True) Then
                     ' Each per-cell request converts its channel into CN_Number just before the
-                    ' send. This overwrites the CN_Number that the CellDataSet and CellInit sends
-                    ' later in the same pass also read.
+                    ' send. The previous CN_Number is restored afterwards for the CellDataSet and
+                    ' CellInit sends later in the same pass.
+                    cn = CN_Number
                     CN_Number = Comm_CH_To_CN_Convert(i)
                     CellDataGet_CommResult(i) = Comm_CellDataGetSend()
+                    CN_Number = cn
                     CellDataGet_SendRequest(i) = False
                 End If
             Next
@@ -571,10 +574,9 @@ Module Comm
         Dim i As Integer
         '
         For i = 1 To 16
-            ' Each finish flag is cleared as it is reported, so a finished measurement is reported
-            ' only once. The flag is cleared before the send result is known.
+            ' Each finish flag is cleared once its report is accepted, so a finished measurement
+            ' is reported only once. A failed send leaves the flag set for the next report.
             If CellStatus(i).MeasureFinish = True Then
-                CellStatus(i).MeasureFinish = False
                 sdt += "1"
             Else
                 sdt += "0"
@@ -584,6 +586,13 @@ Module Comm
         ' The string has one character per cell in cell order. If only cells 1 and 3 have
         ' finished, it is "1010000000000000".
         Comm_MeasureFinish = Comm_CMF(sdt, rdt)
+        If Comm_MeasureFinish = EnumCOMM_RESPONSE.COMM_RES_OK Then
+            For i = 1 To 16
+                If sdt.Substring(i - 1, 1) = "1" Then
+                    CellStatus(i).MeasureFinish = False
+                End If
+            Next
+        End If
         '
     End Function
     '

@@ -50,7 +50,6 @@ Public Class CommTests
     Public Sub CellDataWrittenWithWcd_ReadsBackThroughRcd()
         SetCells("4 0.5 25" & vbLf)
         OpenDevice()
-        StartComm()
         With CellStatus(4).CellData
             ReDim .Quick_Coefs(3) : ReDim .Stability_Coefs(3) : ReDim .Quick_StdAw(3) : ReDim .Stability_StdAw(3)
             .SerialNo = 123456
@@ -62,7 +61,10 @@ Public Class CommTests
             .ResponseTimeAdjValue = -0.012F
         End With
         CN_Number = 4
+        ' A read of another cell in the same pass of the comm loop leaves the write on cell 4.
+        CellDataGet_SendRequest(Comm_CH_To_CN_Convert_Inverse(2)) = True
         CellDataSet_SendRequest = True
+        StartComm()
         WaitFor(Function() Not CellDataSet_SendRequest)
         Assert.Equal(EnumCOMM_RESPONSE.COMM_RES_OK, CellDataSet_CommResult)
 
