@@ -214,7 +214,7 @@ Public Class FrmCellManage
         Dim tmp_CN_Number As Integer
 
         tmp_CN_Number = Comm_CH_To_CN_Convert(CboChSelect.SelectedIndex + 1)
-        If CellStatus(tmp_CN_Number).Connect = False And CellStatus(tmp_CN_Number).Status = EnumCELLSTATUS.CELLSTATUS_OPERATING_INIT Then
+        If CellStatus(tmp_CN_Number).Connect = False OrElse CellStatus(tmp_CN_Number).Status = EnumCELLSTATUS.CELLSTATUS_OPERATING_INIT Then
             Call DispMessage_Error_NotAccept()
         Else
             ' All three item flags and CN_Number must be in place before CellInit_SendRequest is
