@@ -84,6 +84,7 @@ Public Class FrmChConfig
             UseCh = UseCh_Select + 4
 
             Disp_ChEnable()
+            Disp_ChConfig()
         End If
     End Sub
 
