@@ -49,6 +49,8 @@ Partial Public Class FrmMain
                 Exit For
             End If
         Next mo
+        mocs.Dispose()
+        moc1.Dispose()
         Return flag
     End Function
 #End Region
@@ -381,7 +383,7 @@ Partial Public Class FrmMain
                 ' The reply must split into exactly eight comma-separated fields, and the last one
                 ' must start with the model tag.
                 If UBound(strData, 1) = 7 Then
-                    If Trim(strData(7).Substring(0, "AWMT".Length)) = "AWMT" Then
+                    If strData(7).StartsWith("AWMT", StringComparison.Ordinal) Then
                         ' The second character of the first field becomes the return value, so any
                         ' nonzero digit makes the Shown handler close the form even though the
                         ' reply was read.

@@ -20,10 +20,18 @@ Namespace Global.System.Management
             End If
             Return list
         End Function
+
+        ' Holds no handle; the real class releases its WMI connection here.
+        Public Sub Dispose()
+        End Sub
     End Class
 
     Public Class ManagementObjectCollection
         Inherits Collections.Generic.List(Of ManagementObject)
+
+        Public Sub Dispose()
+            Clear()
+        End Sub
     End Class
 
     Public Class ManagementObject
