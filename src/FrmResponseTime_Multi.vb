@@ -68,6 +68,7 @@ Public Class FrmResponseTime_Multi
         ' The timer is stopped first so Disp_Update does not run while the settings are being
         ' saved.
         TmrInterval.Stop()
+        Sound_Stop()
 
         ' Index 0 holds the panel defaults, and indices 1 to 16 hold each channel's own values.
         SetData.ResponseTimeCal_MeasureTime(0) = UdMeasureTime.Value
@@ -347,12 +348,12 @@ Public Class FrmResponseTime_Multi
             Select Case .ShowDialog()
                 Case Windows.Forms.DialogResult.OK
                     '出力ストリームを作成する
-                    Dim sw As System.IO.StreamWriter
+                    Dim sw As System.IO.StreamWriter = Nothing
                     Dim objOnly As String
                     Try
-                        ' The second argument True appends, so picking an existing file adds these
-                        ' rows after its old content. Text is written in Shift-JIS.
-                        sw = My.Computer.FileSystem.OpenTextFileWriter(DlgFileSave.FileName, True, System.Text.Encoding.GetEncoding("Shift-JIS"))
+                        ' The second argument False overwrites, so picking an existing file replaces
+                        ' its old content. Text is written in Shift-JIS.
+                        sw = My.Computer.FileSystem.OpenTextFileWriter(DlgFileSave.FileName, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
                         sw.WriteLine(My.Resources.FILE_TITLE_FILE_NAME & "," & System.IO.Path.GetFileName(DlgFileSave.FileName))
 
                         With ResTime(SelectCH)
@@ -377,6 +378,7 @@ Public Class FrmResponseTime_Multi
                         ' exception the data still counts as unsaved.
                         ResTime(SelectCH).CsvFileSaveFlag = True
                     Catch ex As Exception
+                        If sw IsNot Nothing Then sw.Dispose()
                         DispMessage_Error_FileSave()
                     End Try
                 Case Windows.Forms.DialogResult.Cancel

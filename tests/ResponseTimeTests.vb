@@ -107,7 +107,7 @@ Public Class ResponseTimeTests
             Assert.Equal({My.Resources.DLGMSG_TITLE_FILESAVE & ": " & My.Resources.DLGMSG_FINISH_CALDATA_FILESAVE}, answers.Texts)
         End Using
         Dim csv As String = Assert.Single(Directory.GetFiles(folder, "ResponseTime_*_No1.csv"))
-        Assert.Equal({
+        Dim lines As String() = {
             "FileName," & Path.GetFileName(csv),
             "MeasureTime[min.],5",
             "SaveInterval[min.],1",
@@ -117,8 +117,14 @@ Public Class ResponseTimeTests
             "2,2,25.1,0.740,24.8,45.5",
             "3,3,25.1,0.740,24.8,45.5",
             "4,4,25.1,0.740,24.8,45.5",
-            "5,5,25.1,0.748,24.8,45.5"}, File.ReadAllLines(csv, Text.Encoding.GetEncoding("Shift-JIS")))
+            "5,5,25.1,0.748,24.8,45.5"}
+        Assert.Equal(lines, File.ReadAllLines(csv, Text.Encoding.GetEncoding("Shift-JIS")))
         Assert.True(rt.CsvFileSaveFlag)
+        ' Saved again over that file, the replace confirmed: the file holds this run once.
+        Using answers As New MessageAnswerer(DialogResult.OK), dialog As Timer = AnswerFileDialog(mForm.DlgFileSave, csv)
+            CallPrivate(mForm, "BtnSaveCsvFile_Click", Nothing, EventArgs.Empty)
+        End Using
+        Assert.Equal(lines, File.ReadAllLines(csv, Text.Encoding.GetEncoding("Shift-JIS")))
     End Sub
 
     <Fact>
