@@ -2,7 +2,7 @@ Module ModCellDataFile
 
     'ユーザーセルデータファイルの保存
     Public Function UserCellData_FileSave(FullPath As String, ByRef usercell As modUserType.UserCellData_t) As Integer
-        Dim objFile As System.IO.StreamWriter
+        Dim objFile As System.IO.StreamWriter = Nothing
         Dim filename As String = System.IO.Path.GetFileName(FullPath)
 
         Try
@@ -51,6 +51,12 @@ Module ModCellDataFile
             UserCellData_FileSave = 0
 
         Catch ex As Exception
+            If objFile IsNot Nothing Then
+                Try
+                    objFile.Close()
+                Catch
+                End Try
+            End If
             UserCellData_FileSave = 1
         End Try
 
@@ -140,9 +146,9 @@ Module ModCellDataFile
                     Case "応答時間補正値", "ResponseTimeValue" '応答時間補正値
                         usercell.ResponseTimeAdjValue = CSng(Split(1))
                     Case "備考", "Comments" '　備考
-                        usercell.Comment = Trim(Split(1))
+                        usercell.Comment = Trim(Str(i).Substring(Split(0).Length + 1))
                     Case "作業者名", "OperatorName" '　オペレータネーム
-                        usercell.OperatorName = Trim(Split(1))
+                        usercell.OperatorName = Trim(Str(i).Substring(Split(0).Length + 1))
                     Case "基準水分活性", "StandardWaterActivity" '　基準水分活性
                         ' The arrays are allocated only when this line is present; index 0 is
                         ' unused.

@@ -128,6 +128,8 @@ Public Class CellManageTests
         Using f As New FrmCellManage
             f.Show()
             Click(f, "BtnCellLoad_Click")
+            f.TxtOperatorName.Text = "SATO, K"
+            Click(f, "BtnCellSave_Click")
             f.TxtComment.Text = "LOT 7"
             Using AnswerFileDialog(f.DlgFileSave, file)
                 Assert.Contains(My.Resources.DLGMSG_FINISH_CELLDATA_FILESAVE, Click(f, "BtnFileSave_Click").Single())
