@@ -871,6 +871,7 @@ Public Class MultiPointMeasure
                 'Calibration Process
                 Coefs_Cal()
                 MyDispStatus(EnumMSGID.MSGID_FINISH_CAL_COEFS)
+                GrpSampleSet.Enabled = True
                 GrpCoefs.Enabled = True
                 BtnFileSave.Enabled = True
                 BtnSet.Enabled = True

@@ -34,6 +34,7 @@ Public Class AwCalibrationTests
             Assert.Equal(0.069F, panel.AwCoefs_b(1), 4)
             Assert.Equal(1.0F, panel.AwCoefs_Aw(1), 3)
             Assert.True(panel.BtnSet.Enabled)
+            Assert.True(panel.GrpSampleSet.Enabled)                 ' line type and times free again
 
             ' Save file writes the panel's file text: each point's standard and measured Aw.
             Dim csv As String = Path.Combine(WorkDir, "awcal.csv")
