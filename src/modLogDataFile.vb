@@ -25,6 +25,7 @@ Module modLogDataFile
 
         'ファイルの新規作成（上書き）
         fp = My.Computer.FileSystem.OpenTextFileWriter(FileName, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
+        Try
 
         '装置名称
         fp.WriteLine("AW-Multi")
@@ -75,7 +76,9 @@ Module modLogDataFile
         End If
 
         fp.Flush()
-        fp.Close()
+        Finally
+            fp.Close()
+        End Try
 
     End Sub
     '######################################################################################################
@@ -204,7 +207,7 @@ Module modLogDataFile
     '######################################################################################################
     Function Save_CSVData_QuickMode(ByVal FileName As String, ByRef LogFileInfo As LogFileInfo_t, ByRef LogData() As MeasureData_t) As Boolean
 
-        Dim fp As System.IO.StreamWriter
+        Dim fp As System.IO.StreamWriter = Nothing
         Dim bFileExists As Boolean
 
         ' Existence is checked before opening, because opening for append creates the file. The
@@ -247,6 +250,13 @@ Module modLogDataFile
             Save_CSVData_QuickMode = True
 
         Catch ex As Exception
+
+            If fp IsNot Nothing Then
+                Try
+                    fp.Close()
+                Catch
+                End Try
+            End If
 
             'ファイルオープンエラー時のメッセージ表示
             DispMessage_Error_FileSave()
