@@ -128,6 +128,7 @@ Public Class FrmCalAw_Multi
     ' mode.
     CalMode = 0
     CalMode_SendRequest = True
+    Sound_Stop()
 
   End Sub
 
@@ -899,15 +900,16 @@ Public Class FrmCalAw_Multi
       ' Display Dialog 
       Select Case .ShowDialog()
         Case DialogResult.OK
+          Dim sw As IO.StreamWriter = Nothing
           Try
-            Dim sw As IO.StreamWriter
-            ' The append flag is True, so choosing an existing file adds to it rather than
-            ' replacing it. Text is written as Shift-JIS.
-            sw = My.Computer.FileSystem.OpenTextFileWriter(DlgFileSave.FileName, True, GetEncoding("Shift-JIS"))
+            ' The append flag is False, so choosing an existing file replaces it. Text is written
+            ' as Shift-JIS.
+            sw = My.Computer.FileSystem.OpenTextFileWriter(DlgFileSave.FileName, False, GetEncoding("Shift-JIS"))
             sw.Write(MltMeasure(ch).FileSaveData)
             sw.Close()
             Call DispMessage_Finish_CalData_FileSave()
           Catch ex As Exception
+            If sw IsNot Nothing Then sw.Dispose()
             Call DispMessage_Error_FileSave()
           End Try
 
