@@ -174,7 +174,7 @@ Module ModCellDataFile
 
     'メーカーセルデータファイルの書込み
     Public Function MakerCellData_FileSave(FullPath As String, ByRef Quick_LineType As Integer, ByRef QuickCoefs() As modUserType.AwAdjustCoefs_t, ByRef Stability_LineType As Integer, ByRef StabilityCoefs() As modUserType.AwAdjustCoefs_t) As Integer
-        Dim objFile As System.IO.StreamWriter
+        Dim objFile As System.IO.StreamWriter = Nothing
         Dim i As Integer
         Dim str, filename As String
 
@@ -217,6 +217,12 @@ Module ModCellDataFile
             MakerCellData_FileSave = 0
 
         Catch ex As Exception
+            If objFile IsNot Nothing Then
+                Try
+                    objFile.Close()
+                Catch
+                End Try
+            End If
             MakerCellData_FileSave = 1
         End Try
 
