@@ -1,7 +1,7 @@
 Imports System.ComponentModel
 Imports System.Reflection
 
-''' <summary>FrmCellManage's jobs (J9) through its own handlers, Comm's task and the instrument stand-in.</summary>
+''' <summary>FrmCellManage's jobs through its own handlers, Comm's task and the instrument stand-in.</summary>
 Public Class CellManageTests
     Inherits ProgramTestBase
 
