@@ -69,7 +69,7 @@ Public Class FrmCalAw_Multi
     End If
     UdJudgeTime.Value = SetData.StabilityModeJudgeTime
     UdJudgeRange.Value = CDec(SetData.StabilityModeJudgeRange)
-    If SetData.CalibrationSoundPlay = cls.OFF Then
+    If SetData.CalibrationSoundPlay = EnumOnOff.OFF Then
       OptSoundPlay_OFF.Checked = True
     Else
       OptSoundPlay_ON.Checked = True
@@ -259,9 +259,9 @@ Public Class FrmCalAw_Multi
     SetData.StabilityModeJudgeTime = CInt(UdJudgeTime.Value)
     SetData.StabilityModeJudgeRange = CSng(UdJudgeRange.Value)
     If OptSoundPlay_OFF.Checked Then
-      SetData.CalibrationSoundPlay = cls.OFF
+      SetData.CalibrationSoundPlay = EnumOnOff.OFF
     Else
-      SetData.CalibrationSoundPlay = cls.ON
+      SetData.CalibrationSoundPlay = EnumOnOff.ON
     End If
 
     For idx = 1 To 16

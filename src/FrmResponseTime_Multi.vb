@@ -35,7 +35,7 @@ Public Class FrmResponseTime_Multi
         Else
             OptCellType_AD.Checked = True
         End If
-        If SetData.CalibrationSoundPlay = 0 Then
+        If SetData.CalibrationSoundPlay = EnumOnOff.OFF Then
             OptSoundPlay_OFF.Checked = True
         Else
             OptSoundPlay_ON.Checked = True
@@ -106,9 +106,9 @@ Public Class FrmResponseTime_Multi
             If (Array.IndexOf(mCellSaveFlag, False, 1) < 0) OrElse (DispMessage_Query_ResponseTimeAdjValueNotSave() <> vbNo) Then
                 ' The sound choice is saved only on this path, not in the Closing handler.
                 If OptSoundPlay_OFF.Checked = True Then
-                    SetData.CalibrationSoundPlay = 0
+                    SetData.CalibrationSoundPlay = EnumOnOff.OFF
                 Else
-                    SetData.CalibrationSoundPlay = 1
+                    SetData.CalibrationSoundPlay = EnumOnOff.ON
                 End If
                 Reg_Save_CalibrationSoundPlay()
                 Me.Close()

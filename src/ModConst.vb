@@ -218,7 +218,7 @@ Module ModConst
         GetCellDataComplete = 3
     End Enum
 
-    Public Enum cls
+    Public Enum EnumOnOff
         OFF = 0
         [ON] = 1
     End Enum

@@ -9,7 +9,7 @@ Public Class AwCalibrationTests
 
     <Fact>
     Public Sub TwoPointRun_ReachesTheCoefficientsAndSavesThePointsToFile()
-        SetData.CalibrationSoundPlay = cls.OFF                 ' no buzzer: no sound file here
+        SetData.CalibrationSoundPlay = EnumOnOff.OFF           ' no buzzer: no sound file here
         SetCells("3 0.760 25.0" & vbLf)
         OpenDevice()
         StartComm()
