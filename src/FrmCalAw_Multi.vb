@@ -226,7 +226,7 @@ Public Class FrmCalAw_Multi
   '---------------------------------------------------------------------------
   Private Sub BtnBack_Click(sender As System.Object, e As System.EventArgs) Handles BtnBack.Click
     Dim idx As Integer
-    Dim usech As Integer
+    Dim pt As Integer
 
     '* All MltMeasure_No Not Measureing Check 
     For idx = 1 To 16
@@ -266,8 +266,8 @@ Public Class FrmCalAw_Multi
 
     For idx = 1 To 16
       With MltMeasure(idx)
-        For usech = 1 To 3
-          SetData.StdAw(idx, usech) = .StdAw(usech)
+        For pt = 1 To 3
+          SetData.StdAw(idx, pt) = .StdAw(pt)
         Next
         SetData.LineType(idx) = .LineType
         SetData.SampleTime(idx) = CInt(.MeasureTime)
@@ -784,7 +784,7 @@ Public Class FrmCalAw_Multi
           MltMeasure_No15.Set_Click, _
           MltMeasure_No16.Set_Click
     Dim ch As Integer
-    Dim usech As Integer
+    Dim pt As Integer
 
     ch = CInt(DirectCast(sender, MultiPointMeasure).Tag)
     ' CN_Number is shared with the comm side and must hold this channel's number before the send
@@ -801,24 +801,24 @@ Public Class FrmCalAw_Multi
       If CalMeasureMode = enum_CalMode.Quick Then
         .Quick_LineType = MltMeasure(ch).LineType
         '   AwCoefs Save 
-        For usech = 1 To 2
-          .Quick_Coefs(usech).Aw = MltMeasure(ch).AwCoefs_Aw(usech)
-          .Quick_Coefs(usech).a = MltMeasure(ch).AwCoefs_a(usech)
-          .Quick_Coefs(usech).b = MltMeasure(ch).AwCoefs_b(usech)
+        For pt = 1 To 2
+          .Quick_Coefs(pt).Aw = MltMeasure(ch).AwCoefs_Aw(pt)
+          .Quick_Coefs(pt).a = MltMeasure(ch).AwCoefs_a(pt)
+          .Quick_Coefs(pt).b = MltMeasure(ch).AwCoefs_b(pt)
         Next
-        For usech = 1 To 3
-          .Quick_StdAw(usech) = MltMeasure(ch).StdAw(usech)
+        For pt = 1 To 3
+          .Quick_StdAw(pt) = MltMeasure(ch).StdAw(pt)
         Next
       Else
         .Stability_LineType = MltMeasure(ch).LineType
         '   AwCoefs Save 
-        For usech = 1 To 2
-          .Stability_Coefs(usech).Aw = MltMeasure(ch).AwCoefs_Aw(usech)
-          .Stability_Coefs(usech).a = MltMeasure(ch).AwCoefs_a(usech)
-          .Stability_Coefs(usech).b = MltMeasure(ch).AwCoefs_b(usech)
+        For pt = 1 To 2
+          .Stability_Coefs(pt).Aw = MltMeasure(ch).AwCoefs_Aw(pt)
+          .Stability_Coefs(pt).a = MltMeasure(ch).AwCoefs_a(pt)
+          .Stability_Coefs(pt).b = MltMeasure(ch).AwCoefs_b(pt)
         Next
-        For usech = 1 To 3
-          .Stability_StdAw(usech) = MltMeasure(ch).StdAw(usech)
+        For pt = 1 To 3
+          .Stability_StdAw(pt) = MltMeasure(ch).StdAw(pt)
         Next
       End If
     End With
@@ -827,13 +827,13 @@ Public Class FrmCalAw_Multi
     With MltMeasure(ch)
       Comm.AwCal_SerialNo = .SerialNo
       Comm.AwCal_LineType = .LineType
-      For usech = 1 To 2
-        Comm.AwCal_Coefs(usech).Aw = .AwCoefs_Aw(usech)
-        Comm.AwCal_Coefs(usech).a = .AwCoefs_a(usech)
-        Comm.AwCal_Coefs(usech).b = .AwCoefs_b(usech)
+      For pt = 1 To 2
+        Comm.AwCal_Coefs(pt).Aw = .AwCoefs_Aw(pt)
+        Comm.AwCal_Coefs(pt).a = .AwCoefs_a(pt)
+        Comm.AwCal_Coefs(pt).b = .AwCoefs_b(pt)
       Next
-      For usech = 1 To 3
-        Comm.AwCal_StdAw(usech) = .StdAw(usech)
+      For pt = 1 To 3
+        Comm.AwCal_StdAw(pt) = .StdAw(pt)
       Next
       Comm.AwCal_Comment = .Comment
       Comm.AwCal_Name = CboOperatorName.Text
