@@ -1,6 +1,9 @@
 Imports System.Windows.Forms.DataVisualization.Charting
 Imports System.IO
 Imports System.ComponentModel
+Imports System.Data.SqlTypes
+Imports System.IO.Ports
+Imports System.Threading
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
@@ -8,6 +11,7 @@ Partial Public Class FrmMain
     'Windows フォーム デザイナーで必要です。
     Private components As System.ComponentModel.IContainer
 
+    'WithEventsイベントハンドル変数を使って宣言された場合ドロップダウンリストからイベントを選ぶことができる
     Friend WithEvents ToolStripMenuItem_AwCal As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem_ResponseTimeCal As System.Windows.Forms.ToolStripMenuItem
     ''' <summary>
@@ -98,6 +102,176 @@ Partial Public Class FrmMain
     Friend WithEvents LanguageSettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MnuLanguage_Japanese As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MnuLanguage_English As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GrpNo01 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No01 As System.Windows.Forms.Label
+    Friend WithEvents LblNo01_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No01 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo02 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No02 As System.Windows.Forms.Label
+    Friend WithEvents LblNo02_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No02 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo03 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No03 As System.Windows.Forms.Label
+    Friend WithEvents LblNo03_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No03 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo04 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No04 As System.Windows.Forms.Label
+    Friend WithEvents LblNo04_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No04 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo05 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No05 As System.Windows.Forms.Label
+    Friend WithEvents LblNo05_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No05 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo06 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No06 As System.Windows.Forms.Label
+    Friend WithEvents LblNo06_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No06 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo07 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No07 As System.Windows.Forms.Label
+    Friend WithEvents LblNo07_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No07 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo08 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No08 As System.Windows.Forms.Label
+    Friend WithEvents LblNo08_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No08 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo09 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No09 As System.Windows.Forms.Label
+    Friend WithEvents LblNo09_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No09 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo10 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No10 As System.Windows.Forms.Label
+    Friend WithEvents LblNo10_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No10 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo11 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No11 As System.Windows.Forms.Label
+    Friend WithEvents LblNo11_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No11 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo12 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No12 As System.Windows.Forms.Label
+    Friend WithEvents LblNo12_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No12 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo13 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No13 As System.Windows.Forms.Label
+    Friend WithEvents LblNo13_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No13 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo14 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No14 As System.Windows.Forms.Label
+    Friend WithEvents LblNo14_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No14 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo15 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No15 As System.Windows.Forms.Label
+    Friend WithEvents LblNo15_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No15 As System.Windows.Forms.Label
+    Friend WithEvents GrpNo16 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblLed_No16 As System.Windows.Forms.Label
+    Friend WithEvents LblNo16_Unit As System.Windows.Forms.Label
+    Friend WithEvents LblMeasureData_No16 As System.Windows.Forms.Label
+    Friend WithEvents PnlGraph As System.Windows.Forms.Panel
+    Friend WithEvents Chart1 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents BtnExit As System.Windows.Forms.Button
+    Friend WithEvents BtnDispGraphChange As System.Windows.Forms.Button
+    Friend WithEvents BtnCal As System.Windows.Forms.Button
+    Friend WithEvents PopupMenu_Cal As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CboDateTimeBeforeAfter As System.Windows.Forms.ComboBox
+    Friend WithEvents LblAddDateTimeTitle As System.Windows.Forms.Label
+    Friend WithEvents ChkAddDateTime As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkAddUserText_No01 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No01 As System.Windows.Forms.TextBox
+    Friend WithEvents LblFileNameSample_No01 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSampleTitle_No01 As System.Windows.Forms.Label
+    Friend WithEvents GrpFileSetting_No03 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No03 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No03 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No03 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No03 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No02 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No02 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No02 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No02 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No02 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No04 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No04 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No04 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No04 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No04 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No16 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No16 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No16 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No16 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No16 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No12 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No12 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No12 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No12 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No12 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No11 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No11 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No11 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No11 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No11 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No10 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No10 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No10 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No10 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No10 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No09 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No09 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No09 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No09 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No09 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No14 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No14 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No14 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No14 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No14 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No08 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No08 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No08 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No08 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No08 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No07 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No07 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No07 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No07 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No07 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No13 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No13 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No13 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No13 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No13 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No06 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No06 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No06 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No06 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No06 As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFileSetting_No05 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No05 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No05 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No05 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No05 As System.Windows.Forms.TextBox
+    Friend WithEvents ChkAddNo As System.Windows.Forms.CheckBox
+    Friend WithEvents LblUserFileNameAllTitle As System.Windows.Forms.Label
+    Friend WithEvents TxtUserFileNameAll As System.Windows.Forms.TextBox
+    Friend WithEvents BtnUserFileNameAllSet As System.Windows.Forms.Button
+    Friend WithEvents GrpFileSetting_No15 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblFileNameSampleTitle_No15 As System.Windows.Forms.Label
+    Friend WithEvents LblFileNameSample_No15 As System.Windows.Forms.Label
+    Friend WithEvents ChkAddUserText_No15 As System.Windows.Forms.CheckBox
+    Friend WithEvents TxtUserFileName_No15 As System.Windows.Forms.TextBox
+    Friend WithEvents ChkBulkSave_No04 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No01 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No06 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No05 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No03 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No02 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No15 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No16 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No12 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No11 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No10 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No09 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No14 As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkBulkSave_No08 As System.Windows.Forms.CheckBox
 
     ''' <summary>
     ''' Every Boolean field here starts as False until it is set, so FormLoad reads False before the

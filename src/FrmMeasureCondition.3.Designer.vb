@@ -1,4 +1,0 @@
-Partial Class FrmMeasureCondition
-    Inherits System.Windows.Forms.Form
-
-End Class
