@@ -69,7 +69,7 @@ Friend Class ClsSetData
         ResponseTimeCal_MeasureTime(0) = 5                          '応答時間計算モード 測定時間
         ResponseTimeCal_LogInterval(0) = 0                          '応答時間計算モード データロギング間隔 0:1Sec 1:5Sec
         ResponseTimeCal_CellType(0) = 0                             '応答時間計算モード 0:AWE-CL 1:AWE
-        For i As Integer = 1 To 16
+        For i As Integer = 1 To MAX_CH
             ' Each channel's name starts as an empty string rather than Nothing.
             Person(i) = ""                                          '校正者名
             SampleTime(i) = 30                                      'サンプル加温時間

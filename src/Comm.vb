@@ -148,7 +148,7 @@ Module Comm
                 ResponseTimeCalValue_SendRequest = False
             End If
             '
-            For i = 1 To 16
+            For i = 1 To MAX_CH
                 '
                 If (CellDataGet_SendRequest(i) = True) Then
                     ' Each per-cell request converts its channel into CN_Number just before the
@@ -319,7 +319,7 @@ Module Comm
         Dim i As Integer
         Dim index As Integer
         '
-        For i = 1 To 16
+        For i = 1 To MAX_CH
             ' Modes are rearranged from channel order into cell order. If channel 3 maps to cell
             ' 5, cell 5 gets channel 3's mode.
             index = Comm_CH_To_CN_Convert(i)
@@ -511,7 +511,7 @@ Module Comm
         If ans = EnumCOMM_RESPONSE.COMM_RES_OK Then
             body = rdt.Split(",")
             syokiti = CInt(body(0).Substring(1, 1))
-            For i = 1 To 16
+            For i = 1 To MAX_CH
                 ' Each cell field uses four characters: connected, status, error status and
                 ' calibration alarm.
                 CellStatus(i).Connect = CBool(body(i).Substring(0, 1))
@@ -540,7 +540,7 @@ Module Comm
         If ans = EnumCOMM_RESPONSE.COMM_RES_OK Then
             body = rdt.Split(",")
             syokiti = CInt(body(0).Substring(1, 1))
-            For i = 1 To 16
+            For i = 1 To MAX_CH
                 ' Each cell has two fields: cell 1 uses fields 1 and 2, and cell 16 uses fields 31
                 ' and 32. Fields 33 and 34 hold the ambient temperature and humidity.
                 j = (i - 1) * 2 + 1
@@ -573,7 +573,7 @@ Module Comm
         Dim sdt As String = ""
         Dim i As Integer
         '
-        For i = 1 To 16
+        For i = 1 To MAX_CH
             ' Each finish flag is cleared once its report is accepted, so a finished measurement
             ' is reported only once. A failed send leaves the flag set for the next report.
             If CellStatus(i).MeasureFinish = True Then
@@ -587,7 +587,7 @@ Module Comm
         ' finished, it is "1010000000000000".
         Comm_MeasureFinish = Comm_CMF(sdt, rdt)
         If Comm_MeasureFinish = EnumCOMM_RESPONSE.COMM_RES_OK Then
-            For i = 1 To 16
+            For i = 1 To MAX_CH
                 If sdt.Substring(i - 1, 1) = "1" Then
                     CellStatus(i).MeasureFinish = False
                 End If
@@ -1613,7 +1613,7 @@ Label1:
         cmd = "WMM:"
         cmd += exe.ToString()
         ' Sixteen modes follow the start mode, in cell order from index 1.
-        For i = 1 To 16
+        For i = 1 To MAX_CH
             cmd += String.Format(",{0}", mode(i).ToString())
         Next
         Send_WMM = SendCommand(cmd)

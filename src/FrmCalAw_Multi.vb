@@ -76,7 +76,7 @@ Public Class FrmCalAw_Multi
     End If
 
     '* 各CH
-    For idx = 1 To 16
+    For idx = 1 To MAX_CH
       OptNo(idx).Visible = (idx <= DeviceInfo.UseCH)
       With MltMeasure(idx)
         For pt = 1 To 3
@@ -107,7 +107,7 @@ Public Class FrmCalAw_Multi
     Dim idx As Integer
     Dim pt As Integer
 
-    For idx = 1 To 16
+    For idx = 1 To MAX_CH
       With MltMeasure(idx)
         .LineType = CboLineType.SelectedIndex
         For pt = 1 To 3
@@ -158,7 +158,7 @@ Public Class FrmCalAw_Multi
     If OptCalMode_Quick.Checked = True Then
       CalMeasureMode = 0
       GrpStabilityModeCondition.Enabled = False
-      For idx As Integer = 1 To 16
+      For idx As Integer = 1 To MAX_CH
         MltMeasure(idx).CalMode = CalMeasureMode
       Next
     End If
@@ -169,7 +169,7 @@ Public Class FrmCalAw_Multi
     If OptCalMode_Stability.Checked = True Then
       CalMeasureMode = 1
       GrpStabilityModeCondition.Enabled = True
-      For idx As Integer = 1 To 16
+      For idx As Integer = 1 To MAX_CH
         MltMeasure(idx).CalMode = CalMeasureMode
       Next
     End If
@@ -229,7 +229,7 @@ Public Class FrmCalAw_Multi
     Dim pt As Integer
 
     '* All MltMeasure_No Not Measureing Check 
-    For idx = 1 To 16
+    For idx = 1 To MAX_CH
       ' Back does nothing while any of the 16 channels is not in status No0, so settings are never
       ' saved mid-measurement.
       If MltMeasure(idx).MeasureStatus <> enum_MeasureStatus.No0 Then
@@ -264,7 +264,7 @@ Public Class FrmCalAw_Multi
       SetData.CalibrationSoundPlay = EnumOnOff.ON
     End If
 
-    For idx = 1 To 16
+    For idx = 1 To MAX_CH
       With MltMeasure(idx)
         For pt = 1 To 3
           SetData.StdAw(idx, pt) = .StdAw(pt)
@@ -343,7 +343,7 @@ Public Class FrmCalAw_Multi
 
     ' Layout is suspended so hiding 16 controls causes one layout pass instead of many.
     Me.SuspendLayout()
-    For idx = 1 To 16
+    For idx = 1 To MAX_CH
       MltMeasure(idx).Visible = False
     Next
     ' Index must be 1..16. Otherwise MltMeasure returns Nothing and this line throws.
@@ -606,7 +606,7 @@ Public Class FrmCalAw_Multi
   Private Sub OptNo_Blink()
     Dim idx As Integer
 
-    For idx = 1 To 16
+    For idx = 1 To MAX_CH
       If BlinkFlag(idx) Then
         ' The checked channel button does not blink even when its BlinkFlag is set.
         If OptNo(idx).Checked = False Then

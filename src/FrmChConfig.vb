@@ -32,7 +32,7 @@ Public Class FrmChConfig
         Next
 
         ' Unused channels still show their stored value but are left out of the duplicate check.
-        For i As Integer = UseCh + 1 To 16
+        For i As Integer = UseCh + 1 To MAX_CH
             GrpNo(i).Enabled = False
             CboCnNo(i).SelectedIndex = ChConfig(UseCh_Select + 1, i)
         Next
@@ -45,7 +45,7 @@ Public Class FrmChConfig
 
         ' Colours must be reset first, because the loop treats any colour other than Control as
         ' already taken.
-        For i As Integer = 1 To 16
+        For i As Integer = 1 To MAX_CH
             LblCn(i).BackColor = SystemColors.Control
         Next
 

@@ -77,10 +77,10 @@ Partial Public Class FrmMain
         If Directory.Exists("C:\AW_Multi\Data") = False Then MkDir("C:\AW_Multi\Data")
 
         '計測データバッファクリア
-        For I = 1 To 16
+        For I = 1 To MAX_CH
             ' ReDim discards earlier data. The upper bound is inclusive, so the arrays hold 86401
             ' and 1801 elements.
-            ReDim CellStatus(I).MeasureData(86400)
+            ReDim CellStatus(I).MeasureData(SEC_OF_DAY)
             ReDim CellStatus(I).JudgeData(1800)
             Disp_Bar(I)
         Next
@@ -139,7 +139,7 @@ Partial Public Class FrmMain
             ChkAddDateTime.Checked = .AddDateTime
             ' The stored index must be within the combo item range, or this throws.
             CboDateTimeBeforeAfter.SelectedIndex = .DateTimeBeforeAfter
-            For I = 1 To 16
+            For I = 1 To MAX_CH
                 ChkAddUserText(I).Checked = .AddUserText(I)
                 ' A per-channel name box is editable only while its checkbox is ticked.
                 TxtUserFileName(I).Enabled = ChkAddUserText(I).Checked
@@ -257,7 +257,7 @@ Partial Public Class FrmMain
             GrpFileSetting(I).Visible = True
         Next
         ' When UseCH is 16 this loop does not run.
-        For I = DeviceInfo.UseCH + 1 To 16
+        For I = DeviceInfo.UseCH + 1 To MAX_CH
             GrpNo(I).Visible = False
             GrpFileSetting(I).Visible = False
         Next
@@ -275,7 +275,7 @@ Partial Public Class FrmMain
         ' at least 1, or the list is empty.
         CboDispGraphCh.SelectedIndex = 0
 
-        For I = 1 To 16
+        For I = 1 To MAX_CH
             If SetData.MeasureMode(I) = 0 Then
                 GrpNo(I).Text = String.Format("No.{0}【Q】", I.ToString())
                 ' With selection 0, the tooltip shows fixed aging and measure times and no log
@@ -492,7 +492,7 @@ Partial Public Class FrmMain
 #Region "計測ブザーOFFボタン処理"
     Private Sub BtnSoundStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSoundStop.Click
         Dim I As Integer
-        For I = 1 To 16
+        For I = 1 To MAX_CH
             ' Every channel's buzzer flag is cleared so the sound is not triggered again.
             CellStatus(I).BuzzerFlag = False
         Next
@@ -543,7 +543,7 @@ Partial Public Class FrmMain
         FrmCalAw_Multi.Dispose()
         ' The dialog tracked the connections itself; a cell still plugged in is taken as newly
         ' connected, so it gets a new log file.
-        For ch As Integer = 1 To 16
+        For ch As Integer = 1 To MAX_CH
             CellStatus(ch).PrevConnect = False
         Next
         ' The calibration dialog can change the settings, so the conditions display is refreshed.
@@ -566,7 +566,7 @@ Partial Public Class FrmMain
         TmrTick.Stop()
         FrmResponseTime_Multi.ShowDialog()
         FrmResponseTime_Multi.Dispose()
-        For ch As Integer = 1 To 16
+        For ch As Integer = 1 To MAX_CH
             CellStatus(ch).PrevConnect = False
         Next
         TmrTick.Start()

@@ -31,9 +31,8 @@ Partial Public Class FrmMain
                            ByVal time As Integer, _
                            ByVal value As Single)
         Dim CalTime As Double
-        Const CONST_1DAY_SECOND As Double = 86400
         '' 開始から経過時間を日数に換算
-        CalTime = time / CONST_1DAY_SECOND
+        CalTime = time / SEC_OF_DAY
 
 
         Chart1.Series(Index - 1).Points.AddXY(CalTime, value)
@@ -41,7 +40,7 @@ Partial Public Class FrmMain
         ' overshoot. With the maximum at 1/24 and a point at 5400 s (0.0625 day), the maximum
         ' becomes 2/24 (about 0.0833).
         If CalTime > Chart1.ChartAreas(0).AxisX.Maximum Then
-            Chart1.ChartAreas(0).AxisX.Maximum += 1 / 24
+            Chart1.ChartAreas(0).AxisX.Maximum += AXIS_TIME_60MIN
         End If
 
     End Sub
@@ -114,7 +113,7 @@ Partial Public Class FrmMain
 
         ' All 16 channels are reset, not just DeviceInfo.UseCH. CellStatus is indexed by the
         ' converted number, while the display, LED and file calls take the channel number.
-        For CH As Integer = 1 To 16
+        For CH As Integer = 1 To MAX_CH
             No = Comm_CH_To_CN_Convert(CH)
             CellStatus(No).ElapsedTime = 0
             Disp_Bar(CH)
@@ -144,7 +143,7 @@ Partial Public Class FrmMain
 
         ' Setting TxtUserFileName fires its TextChanged handler, which updates
         ' FileSetting.UserText and the sample. Unchecked channels keep their own text.
-        For CH As Integer = 1 To 16
+        For CH As Integer = 1 To MAX_CH
             If ChkAddUserText(CH).Checked Then
                 TxtUserFileName(CH).Text = TxtUserFileNameAll.Text
             End If

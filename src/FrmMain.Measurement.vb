@@ -479,7 +479,7 @@ Partial Public Class FrmMain
                 BuzzerOnFlag = False
                 ' Scans all 16 entries, not only UseCH. Any single set flag keeps the loop sound
                 ' playing.
-                For ch = 1 To 16
+                For ch = 1 To MAX_CH
                     If CellStatus(ch).BuzzerFlag = True Then
                         BuzzerOnFlag = True
                     End If
@@ -499,7 +499,7 @@ Partial Public Class FrmMain
                 If mCellConnectCount = mNoConnect Then
 
                     BuzzerOnFlag = False
-                    For ch = 1 To 16
+                    For ch = 1 To MAX_CH
                         If CellStatus(ch).BuzzerFlag = True Then
                             BuzzerOnFlag = True
                         End If
@@ -897,7 +897,7 @@ Partial Public Class FrmMain
         Chart1.ChartAreas(0).AxisY.Title = My.Resources.GRAPH_TITLE_Y_AXIS
 
         Chart1.Series.Clear()
-        For n = 1 To 16
+        For n = 1 To MAX_CH
             Chart1.Series.Add(n.ToString)
             ' Series n-1 belongs to channel n, hidden at start.
             With Chart1.Series(n - 1)
@@ -918,14 +918,14 @@ Partial Public Class FrmMain
         Dim n As Integer
         Dim vaxisx As DataVisualization.Charting.Axis
 
-        For n = 1 To 16
+        For n = 1 To MAX_CH
             Graph_ChDataClear(n)
         Next
 
         vaxisx = Chart1.ChartAreas(0).AxisX
         vaxisx.ScaleView.Position = 0
         ' Time X values are in days, so 1/24 is a one-hour initial view.
-        vaxisx.Maximum = 1 / 24 '1時間
+        vaxisx.Maximum = AXIS_TIME_60MIN '1時間
     End Sub
 
 #End Region

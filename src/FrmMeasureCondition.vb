@@ -61,7 +61,7 @@ Partial Public Class FrmMeasureCondition
         End If
 
         ' All 16 channels are loaded, even ones hidden because UseCH is smaller.
-        For I = 1 To 16 Step 1
+        For I = 1 To MAX_CH Step 1
             If SetData.MeasureMode(I) = 0 Then
                 OptQuick(I).Checked = True
             Else
@@ -79,7 +79,7 @@ Partial Public Class FrmMeasureCondition
             GrpNo(I).Visible = True
         Next
 
-        For I = DeviceInfo.UseCH + 1 To 16 Step 1
+        For I = DeviceInfo.UseCH + 1 To MAX_CH Step 1
             GrpNo(I).Visible = False
         Next
 
@@ -125,7 +125,7 @@ Partial Public Class FrmMeasureCondition
         ' Copies channel 0 to all 16 channels, hidden ones included. Setting Checked raises the
         ' per-channel handlers, so enabled states follow. Values are copied even into disabled
         ' fields.
-        For I = 1 To 16 Step 1
+        For I = 1 To MAX_CH Step 1
             OptStability(I).Checked = OptStability(0).Checked
             OptQuick(I).Checked = OptQuick(0).Checked
             UdJudgeTime(I).Value = UdJudgeTime(0).Value
@@ -182,7 +182,7 @@ Partial Public Class FrmMeasureCondition
             Comm.QuickAgingTime = CInt(UdQuickModeAgingTime.Value)
 
             ' Hidden channels are saved too, keeping their loaded or copied values.
-            For I = 1 To 16 Step 1
+            For I = 1 To MAX_CH Step 1
                 If OptStability(I).Checked = True Then
                     SetData.MeasureMode(I) = 1
                 Else

@@ -10,7 +10,7 @@ Public Class FrmResponseTime_Multi
         Dim Index As Integer
 
         ' The flags start as True so Back does not prompt before anything has been measured.
-        For Index = 1 To 16
+        For Index = 1 To MAX_CH
             mCsvFileSaveFlag(Index) = True
             mCellSaveFlag(Index) = True
         Next
@@ -45,11 +45,11 @@ Public Class FrmResponseTime_Multi
         For Index = 1 To DeviceInfo.UseCH
             OptNo(Index).Visible = True
         Next
-        For Index = DeviceInfo.UseCH + 1 To 16
+        For Index = DeviceInfo.UseCH + 1 To MAX_CH
             OptNo(Index).Visible = False
         Next
 
-        For Index = 1 To 16
+        For Index = 1 To MAX_CH
             With ResTime(Index)
                 .CellType = SetData.ResponseTimeCal_CellType(Index)
                 .MeasureTime = SetData.ResponseTimeCal_MeasureTime(Index)
@@ -80,7 +80,7 @@ Public Class FrmResponseTime_Multi
         End If
 
         Dim Index As Integer
-        For Index = 1 To 16
+        For Index = 1 To MAX_CH
             With ResTime(Index)
                 SetData.ResponseTimeCal_MeasureTime(Index) = .MeasureTime
                 SetData.ResponseTimeCal_LogInterval(Index) = .LoggingTime
@@ -129,7 +129,7 @@ Public Class FrmResponseTime_Multi
     Private Sub Disp_ResTime(Index As Integer)
         Dim i As Integer
         Me.SuspendLayout()
-        For i = 1 To 16
+        For i = 1 To MAX_CH
             ResTime(i).Visible = False
         Next
         ResTime(Index).Visible = True
@@ -285,7 +285,7 @@ Public Class FrmResponseTime_Multi
 
     Private Sub OptNo_Blink()
         Dim Index As Integer
-        For Index = 1 To 16
+        For Index = 1 To MAX_CH
             If BlinkFlag(Index) = True Then
                 ' The selected channel is not blinked, even when it has unsaved results.
                 If OptNo(Index).Checked = False Then
@@ -402,7 +402,7 @@ Public Class FrmResponseTime_Multi
 
         ' All 16 channels are updated, including those hidden because they are above
         ' DeviceInfo.UseCH.
-        For Index = 1 To 16
+        For Index = 1 To MAX_CH
             With ResTime(Index)
                 .CellType = CellType
                 .MeasureTime = UdMeasureTime.Value
@@ -431,7 +431,7 @@ Public Class FrmResponseTime_Multi
     ''' </summary>
     Private Sub OptSoundPlay_ON_CheckedChanged(sender As Object, e As EventArgs) Handles OptSoundPlay_ON.CheckedChanged
         Dim Index As Integer
-        For Index = 1 To 16
+        For Index = 1 To MAX_CH
             With ResTime(Index)
                 .SoundPlayFlag = OptSoundPlay_ON.Checked
             End With

@@ -191,13 +191,13 @@ Module modRegistry
         Dim Layer() As String
         Dim NO As Integer
 
-        For i = 1 To 13
+        For i = 1 To MAX_CH_CONFIG
             KEY = String.Format("ChConfig_CH{0}", (i + 3).ToString("00"))
             ' The 13 keys cover ChConfig_CH04 to ChConfig_CH16, since i = 1 gives "CH04". Each
             ' value must hold at least 16 comma-separated integers. Fewer fields raise
             ' IndexOutOfRangeException. A missing key falls back to CH_CONFIG_INIT(i - 1).
             Layer = Split(GetSetting("AW-Multi", "SYSTEM", KEY, CH_CONFIG_INIT(i - 1)), ",")
-            For NO = 1 To 16
+            For NO = 1 To MAX_CH
                 ChConfig(i, NO) = CInt(Layer(NO - 1))
             Next
         Next
@@ -209,12 +209,12 @@ Module modRegistry
         Dim Value As String
         Dim NO As Integer
 
-        For i = 1 To 13
+        For i = 1 To MAX_CH_CONFIG
             KEY = String.Format("ChConfig_CH{0}", (i + 3).ToString("00"))
             ' Each entry is written with two digits and comma-joined, for example "03,01,...".
             ' This is the same layout the load splits, and CInt("03") reads back 3.
             Value = String.Format("{0}", ChConfig(i, 1).ToString("00"))
-            For NO = 2 To 16
+            For NO = 2 To MAX_CH
                 Value = Value & String.Format(",{0}", ChConfig(i, NO).ToString("00"))
             Next
             SaveSetting("AW-Multi", "SYSTEM", KEY, Value)
@@ -331,7 +331,7 @@ Module modRegistry
         Dim KEY(7) As String
 
         ' Per-channel arrays are indexed 0 to 16, which is 17 entries.
-        For i = 0 To 16
+        For i = 0 To MAX_CH
             ' These four keys use a two-digit index ("MeasureMode_00"). The ResponseTimeCal keys
             ' below use an unpadded one ("ResponseTimeCal_MeasureTime_0"). Load and save must
             ' build identical names, or stored values stop being found.
@@ -361,7 +361,7 @@ Module modRegistry
         Dim i As Integer
         Dim KEY(7) As String
 
-        For i = 0 To 16
+        For i = 0 To MAX_CH
             KEY(0) = String.Format("MeasureMode_{0}", i.ToString("00"))
             KEY(1) = String.Format("JudgeTime_{0}", i.ToString("00"))
             KEY(2) = String.Format("JudgeRange_{0}", i.ToString("00"))
@@ -392,7 +392,7 @@ Module modRegistry
         Dim i As Integer
         Dim KEY As String
 
-        For i = 0 To 16
+        For i = 0 To MAX_CH
             KEY = String.Format("LineType_{0}", i.ToString("00"))
             ' A missing key keeps whatever SetData.LineType(i) already holds, not a fixed default.
             ' The CSng step lets a stored "1.0" load. CInt then rounds halves to even, so "2.5"
@@ -406,7 +406,7 @@ Module modRegistry
         Dim i As Integer
         Dim KEY As String
 
-        For i = 0 To 16
+        For i = 0 To MAX_CH
             KEY = String.Format("LineType_{0}", i.ToString("00"))
             SaveSetting("AW-Multi", "SYSTEM", KEY, SetData.LineType(i).ToString())
         Next
@@ -423,7 +423,7 @@ Module modRegistry
         Dim NO As Integer
         Dim KEY As String
 
-        For i = 0 To 16
+        For i = 0 To MAX_CH
             For NO = 1 To 3
                 KEY = String.Format("StdAw_{0}_{1}", i.ToString("00"), NO.ToString())
                 ' The default is the current in-memory standard, formatted like the save. There
@@ -439,7 +439,7 @@ Module modRegistry
         Dim NO As Integer
         Dim KEY As String
 
-        For i = 0 To 16
+        For i = 0 To MAX_CH
             For NO = 1 To 3
                 KEY = String.Format("StdAw_{0}_{1}", i.ToString("00"), NO.ToString())
                 ' Only three decimals are stored. A value of 0.7534 is saved as "0.753" and
@@ -485,7 +485,7 @@ Module modRegistry
         Dim KEY As String
         Dim i As Integer
 
-        For i = 0 To 16
+        For i = 0 To MAX_CH
             KEY = String.Format("SampleTime_{0}", i.ToString("00"))
             ' A missing key keeps the current in-memory sampling time.
             SetData.SampleTime(i) = CInt(GetSetting("AW-Multi", "SYSTEM", KEY, SetData.SampleTime(i).ToString()))
@@ -499,7 +499,7 @@ Module modRegistry
         Dim KEY As String
         Dim i As Integer
 
-        For i = 0 To 16
+        For i = 0 To MAX_CH
             KEY = String.Format("SampleTime_{0}", i.ToString("00"))
             SaveSetting("AW-Multi", "SYSTEM", KEY, SetData.SampleTime(i).ToString())
         Next
@@ -538,7 +538,7 @@ Module modRegistry
         Dim i As Integer
         Dim KEY As String
 
-        For i = 1 To 16
+        For i = 1 To MAX_CH
             KEY = String.Format("SerialNo_{0}", i.ToString("00"))
             ' Serial numbers use channels 1 to 16 only; index 0 is neither read nor written. A
             ' missing key keeps the in-memory value.
@@ -551,7 +551,7 @@ Module modRegistry
         Dim KEY As String
 
 
-        For i = 1 To 16
+        For i = 1 To MAX_CH
             KEY = String.Format("SerialNo_{0}", i.ToString("00"))
             ' Values are padded to six digits, so 42 is stored as "000042" and CLng reads it back
             ' as 42. Values above 999999 keep all their digits.
@@ -810,7 +810,7 @@ Module modRegistry
         ReDim FileSetting.UserText(16)
         ReDim FileSetting.BulkSaveFlag(16)
         FileSetting.UserText_All = GetSetting("AW-Multi", "SYSTEM", "UserText_All", "")
-        For i = 1 To 16
+        For i = 1 To MAX_CH
             KEY = String.Format("AddUserText_{0}", i.ToString())
             ' Boolean.ToString writes "True" or "False", which CBool reads back. These keys use an
             ' unpadded index ("AddUserText_1").
@@ -833,7 +833,7 @@ Module modRegistry
         Dim KEY As String
 
         SaveSetting("AW-Multi", "SYSTEM", "UserText_All", FileSetting.UserText_All)
-        For i = 1 To 16
+        For i = 1 To MAX_CH
             KEY = String.Format("AddUserText_{0}", i.ToString())
             SaveSetting("AW-Multi", "SYSTEM", KEY, FileSetting.AddUserText(i).ToString())
             KEY = String.Format("UserText_{0}", i.ToString())
