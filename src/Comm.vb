@@ -431,10 +431,10 @@ Module Comm
                 .Comment = Trim(body(19).Substring(0, 16))
                 .OperatorName = Trim(body(20).Substring(0, 16))
                 '
-                For i = 1 To 3
+                For i = 1 To MAX_POINT_AW
                     .Quick_StdAw(i) = CSng(body(i - 1 + 21)) / 1000
                 Next
-                For i = 1 To 3
+                For i = 1 To MAX_POINT_AW
                     ' Four characters are kept so the last field drops the frame trailer.
                     .Stability_StdAw(i) = CSng(body(i - 1 + 24).Substring(0, 4)) / 1000
                 Next
@@ -1595,7 +1595,7 @@ Label1:
 
         cmd = String.Format("WHC:3,{0},{1}", (ch - 1).ToString("00"), mode.ToString())
         '
-        For i = 1 To 3
+        For i = 1 To MAX_POINT_AW
             ' The three standard Aw values use indexes 1 to 3, scaled like Aw above.
             aw = CInt(stdaw(i) * 1000)
             cmd += String.Format(",{0}", aw.ToString("0000"))

@@ -57,7 +57,7 @@ Public Class FrmCalAw_Multi
 
     '* 共通設定
     CboLineType.SelectedIndex = SetData.LineType(0)
-    For idx = 1 To 3
+    For idx = 1 To MAX_POINT_AW
       StdAw00(idx) = SetData.StdAw(0, idx)
       TxtStdAw(idx).Text = StdAw00(idx).ToString("0.000")
     Next
@@ -79,7 +79,7 @@ Public Class FrmCalAw_Multi
     For idx = 1 To MAX_CH
       OptNo(idx).Visible = (idx <= DeviceInfo.UseCH)
       With MltMeasure(idx)
-        For pt = 1 To 3
+        For pt = 1 To MAX_POINT_AW
           .StdAw(pt) = SetData.StdAw(idx, pt)
         Next
         .LineType = SetData.LineType(idx)
@@ -110,7 +110,7 @@ Public Class FrmCalAw_Multi
     For idx = 1 To MAX_CH
       With MltMeasure(idx)
         .LineType = CboLineType.SelectedIndex
-        For pt = 1 To 3
+        For pt = 1 To MAX_POINT_AW
           .StdAw(pt) = StdAw00(pt)
         Next
         .MeasureTime = UdSampleTime.Value
@@ -208,7 +208,7 @@ Public Class FrmCalAw_Multi
       TxtStdAw(idx).ReadOnly = False
       TxtStdAw(idx).TabStop = True
     Next
-    For idx = uselntp + 1 To 3
+    For idx = uselntp + 1 To MAX_POINT_AW
       With LblStdPointNo(idx)
         .BackColor = System.Drawing.SystemColors.Control
         .Enabled = False
@@ -241,7 +241,7 @@ Public Class FrmCalAw_Multi
     SetData.LineType(0) = CboLineType.SelectedIndex
     ' Row 0 of SetData holds the form-wide defaults, and rows 1..16 hold the per-channel values.
     SetData.SampleTime(0) = CInt(UdSampleTime.Value)
-    For idx = 1 To 3
+    For idx = 1 To MAX_POINT_AW
       ' StdAw00 only changes when a text box passes Validating, so a text box that was never
       ' validated saves its previous value.
       SetData.StdAw(0, idx) = StdAw00(idx)
@@ -266,7 +266,7 @@ Public Class FrmCalAw_Multi
 
     For idx = 1 To MAX_CH
       With MltMeasure(idx)
-        For pt = 1 To 3
+        For pt = 1 To MAX_POINT_AW
           SetData.StdAw(idx, pt) = .StdAw(pt)
         Next
         SetData.LineType(idx) = .LineType
@@ -806,7 +806,7 @@ Public Class FrmCalAw_Multi
           .Quick_Coefs(pt).a = MltMeasure(ch).AwCoefs_a(pt)
           .Quick_Coefs(pt).b = MltMeasure(ch).AwCoefs_b(pt)
         Next
-        For pt = 1 To 3
+        For pt = 1 To MAX_POINT_AW
           .Quick_StdAw(pt) = MltMeasure(ch).StdAw(pt)
         Next
       Else
@@ -817,7 +817,7 @@ Public Class FrmCalAw_Multi
           .Stability_Coefs(pt).a = MltMeasure(ch).AwCoefs_a(pt)
           .Stability_Coefs(pt).b = MltMeasure(ch).AwCoefs_b(pt)
         Next
-        For pt = 1 To 3
+        For pt = 1 To MAX_POINT_AW
           .Stability_StdAw(pt) = MltMeasure(ch).StdAw(pt)
         Next
       End If
@@ -832,7 +832,7 @@ Public Class FrmCalAw_Multi
         Comm.AwCal_Coefs(pt).a = .AwCoefs_a(pt)
         Comm.AwCal_Coefs(pt).b = .AwCoefs_b(pt)
       Next
-      For pt = 1 To 3
+      For pt = 1 To MAX_POINT_AW
         Comm.AwCal_StdAw(pt) = .StdAw(pt)
       Next
       Comm.AwCal_Comment = .Comment

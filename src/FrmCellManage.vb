@@ -256,7 +256,7 @@ Public Class FrmCellManage
         UdSerialNo.Text = ""
         LblStabilityLineType.Text = ""
         LblQuickLineType.Text = ""
-        For i As Integer = 1 To 3
+        For i As Integer = 1 To MAX_POINT_AW
             LblStabilityStdAw(i).Text = ""
             LblStabilityAdjAw(i).Text = ""
             LblQuickStdAw(i).Text = ""
@@ -267,7 +267,7 @@ Public Class FrmCellManage
         LblResponseTimeAdjValue.Text = ""
         TxtComment.Text = ""
         TxtOperatorName.Text = ""
-        For i As Integer = 1 To 3
+        For i As Integer = 1 To MAX_POINT_AW
             LblStabilityStdAw(i).Text = ""
             LblQuickStdAw(i).Text = ""
         Next
@@ -364,7 +364,7 @@ Public Class FrmCellManage
         Dim tmp_AdjustedAw As Single
         Dim iLp As Integer
 
-        For iLp = 1 To 3
+        For iLp = 1 To MAX_POINT_AW
             LblStabilityStdAw(iLp).Text = ""
             LblStabilityAdjAw(iLp).Text = ""
             LblQuickStdAw(iLp).Text = ""

@@ -62,7 +62,7 @@ Public Class MultiPointMeasure
 
         SuspendLayout()
 
-        For i = 1 To 3
+        For i = 1 To MAX_POINT_AW
             ' The rows are 19 pixels apart, e.g. point 3 is at y = 38. The label, reference and
             ' measured columns start at x = 0, 47 and 132.
             LblPointNo(i) = New Label() With { _
@@ -409,7 +409,7 @@ Public Class MultiPointMeasure
                 TxtAw(i).TabStop = False
             End If
         Next
-        For i = mSamplePointMax + 1 To 3
+        For i = mSamplePointMax + 1 To MAX_POINT_AW
             LblPointNo(i).BackColor = SystemColors.Control
             LblPointNo(i).Enabled = False
             TxtStdAw(i).Enabled = False
@@ -701,7 +701,7 @@ Public Class MultiPointMeasure
                 TxtAw(i).ReadOnly = False
                 TxtAw(i).TabStop = True
             Next
-            For i = max + 1 To 3
+            For i = max + 1 To MAX_POINT_AW
                 TxtAw(i).ReadOnly = True
                 TxtAw(i).TabStop = False
             Next
@@ -736,7 +736,7 @@ Public Class MultiPointMeasure
 
                 Me.LblMessage.Text = My.Resources.MSG_NO_SAMPLE
                 Me.TxtResult.Text = ""
-                For i As Integer = 1 To 3
+                For i As Integer = 1 To MAX_POINT_AW
                     Me.TxtAw(i).Text = ""
                 Next
                 Me.GrpSampleSet.Enabled = False

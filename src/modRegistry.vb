@@ -424,7 +424,7 @@ Module modRegistry
         Dim KEY As String
 
         For i = 0 To MAX_CH
-            For NO = 1 To 3
+            For NO = 1 To MAX_POINT_AW
                 KEY = String.Format("StdAw_{0}_{1}", i.ToString("00"), NO.ToString())
                 ' The default is the current in-memory standard, formatted like the save. There
                 ' are 17 channels × 3 standards, giving 51 keys from "StdAw_00_1" to "StdAw_16_3".
@@ -440,7 +440,7 @@ Module modRegistry
         Dim KEY As String
 
         For i = 0 To MAX_CH
-            For NO = 1 To 3
+            For NO = 1 To MAX_POINT_AW
                 KEY = String.Format("StdAw_{0}_{1}", i.ToString("00"), NO.ToString())
                 ' Only three decimals are stored. A value of 0.7534 is saved as "0.753" and
                 ' reloads as 0.753.
