@@ -397,7 +397,7 @@ Module modRegistry
             ' A missing key keeps whatever SetData.LineType(i) already holds, not a fixed default.
             ' The CSng step lets a stored "1.0" load. CInt then rounds halves to even, so "2.5"
             ' becomes 2.
-            SetData.LineType(i) = CInt(CSng(GetSetting("AW-Multi", "SYSTEM", KEY, SetData.LineType(i).ToString())))
+            SetData.LineType(i) = CInt(GetSetting("AW-Multi", "SYSTEM", KEY, SetData.LineType(i).ToString()))
         Next
 
     End Sub
