@@ -38,11 +38,12 @@ Public Class AwCalibrationTests
 
             ' Save file writes the panel's file text: each point's standard and measured Aw.
             Dim csv As String = Path.Combine(WorkDir, "awcal.csv")
-            File.Delete(csv)
+            File.WriteAllText(csv, "earlier run" & vbCrLf)       ' replaced, the dialog's question answered OK
             Using dialog As Timer = AnswerFileDialog(form.DlgFileSave, csv), answers As New MessageAnswerer(DialogResult.OK)
                 CallPrivate(panel, "BtnFileSave_Click", Nothing, EventArgs.Empty)
             End Using
             Dim lines As String() = File.ReadAllLines(csv, Text.Encoding.GetEncoding("Shift-JIS"))
+            Assert.DoesNotContain("earlier run", lines)
             For Each line As String In {"SerialNo.,000003", "Comments,""ROOM A""", "No,StandardAw,MeasuredAw", "1,0.753,0.760", "2,0.843,0.860", "a1,0.90000", "b1,0.06900", "Aw1,1.000"}
                 Assert.Contains(line, lines)
             Next

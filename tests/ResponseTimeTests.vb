@@ -107,7 +107,7 @@ Public Class ResponseTimeTests
             Assert.Equal({My.Resources.DLGMSG_TITLE_FILESAVE & ": " & My.Resources.DLGMSG_FINISH_CALDATA_FILESAVE}, answers.Texts)
         End Using
         Dim csv As String = Assert.Single(Directory.GetFiles(folder, "ResponseTime_*_No1.csv"))
-        Dim lines As String() = {
+        Assert.Equal({
             "FileName," & Path.GetFileName(csv),
             "MeasureTime[min.],5",
             "SaveInterval[min.],1",
@@ -117,14 +117,22 @@ Public Class ResponseTimeTests
             "2,2,25.1,0.740,24.8,45.5",
             "3,3,25.1,0.740,24.8,45.5",
             "4,4,25.1,0.740,24.8,45.5",
-            "5,5,25.1,0.748,24.8,45.5"}
-        Assert.Equal(lines, File.ReadAllLines(csv, Text.Encoding.GetEncoding("Shift-JIS")))
+            "5,5,25.1,0.748,24.8,45.5"}, File.ReadAllLines(csv, Text.Encoding.GetEncoding("Shift-JIS")))
         Assert.True(rt.CsvFileSaveFlag)
-        ' Saved again over that file, the replace confirmed: the file holds this run once.
+    End Sub
+
+    <Fact>
+    Public Sub SaveCsv_OverAnEarlierFile_TheReplaceConfirmed_HoldsOnlyThisRun()
+        RunPanel1()
+        Dim csv As String = Path.Combine(WorkDir, "rt-earlier.csv")
+        File.WriteAllText(csv, "earlier run" & vbCrLf)
+        ' The dialog's own question on the existing file is answered OK.
         Using answers As New MessageAnswerer(DialogResult.OK), dialog As Timer = AnswerFileDialog(mForm.DlgFileSave, csv)
             CallPrivate(mForm, "BtnSaveCsvFile_Click", Nothing, EventArgs.Empty)
         End Using
-        Assert.Equal(lines, File.ReadAllLines(csv, Text.Encoding.GetEncoding("Shift-JIS")))
+        Dim lines As String() = File.ReadAllLines(csv, Text.Encoding.GetEncoding("Shift-JIS"))
+        Assert.Equal("FileName,rt-earlier.csv", lines(0))
+        Assert.Equal({"5,5,25.1,0.748,24.8,45.5"}, lines.Skip(9))
     End Sub
 
     <Fact>
