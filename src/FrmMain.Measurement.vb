@@ -823,9 +823,10 @@ Partial Public Class FrmMain
         file_path = "C:\AW_Multi\Data\" & file_name & ".csv"
         file_open_success_flag = False
         postfixNo = 0
-        ' If the open fails, for example while another program holds the file, name(1), name(2)
-        ' and so on are tried. The loop ends only when an open succeeds. The header is decided
-        ' again for each path.
+        ' If the open fails while another program holds the file, name(1), name(2) and so on are
+        ' tried. The header is decided again for each path. An open that fails on a name not yet
+        ' there (folder missing, writing denied, name too long) fails for every name, so the save
+        ' is reported and given up.
         Do
             Try
                 'WRITE FILE CHECK
@@ -842,6 +843,10 @@ Partial Public Class FrmMain
                 FileWriter(0) = My.Computer.FileSystem.OpenTextFileWriter(file_path, True, System.Text.Encoding.GetEncoding("Shift-JIS"))
                 file_open_success_flag = True
             Catch ex As Exception
+                If Not My.Computer.FileSystem.FileExists(file_path) Then
+                    DispMessage_Error_FileSave()
+                    Exit Sub
+                End If
                 postfixNo += 1
                 postfixText = String.Format("({0})", postfixNo)
                 file_path = "C:\AW_Multi\Data\" & file_name & postfixText & ".csv"

@@ -226,6 +226,26 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub BulkFile_ThatNoNameCanOpen_IsReportedAndTheCellStillFinishes()
+        SetData.JudgeTime(2) = 1
+        Reg_Save_Setup()
+        ShowMain()
+        mForm.ChkBulkSave_No02.Checked = True
+        ' Longer than a file name may be, so name(1), name(2) and so on cannot be opened either.
+        mForm.TxtBulkSaveFileName.Text = "Batch" & New String("L"c, 245)
+        CallPrivate(mForm, "TxtBulkSaveFileName_Validating", mForm.TxtBulkSaveFileName, New ComponentModel.CancelEventArgs())
+
+        SetCells("1 0.6 24 start" & vbLf)
+        TickUntilConnected(2)
+        Using answers As New MessageAnswerer(DialogResult.OK)
+            TickUntil(Function() CellStatus(1).Status = 8, 70)
+            Assert.Equal({My.Resources.DLGMSG_TITLE_FILESAVE & ": " & My.Resources.DLGMSG_ERROR_FILESAVE}, answers.Texts)
+        End Using
+        Assert.Equal(Color.Red, mForm.LblLed_No02.BackColor)
+        Assert.Empty(DataFiles("Batch*"))
+    End Sub
+
+    <Fact>
     Public Sub Exit_AsksThenSavesTheFileSettingsForTheNextStart()
         ShowMain()
         mForm.ChkAddUserText_No03.Checked = True
